@@ -1,0 +1,54 @@
+Partial Class frm_WelletraTool
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_IW_PME_max_Speed As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos2 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos1 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos8 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CS_IW_ParA_max_Pos As System.Windows.Forms.TextBox
+    Friend WithEvents txt_CS_IW_ParA_min_Pos As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos7 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos4 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Rueckmeldung_Vor_PosAusgefahren As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Rueckmeldung_Vor_PosEingefahren As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Poti_Einstellung2 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Verzoegerung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Beschleunigung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Poti_Einstellung As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_max_Frequenz As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Rueckmeldung_Ausgefahren As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Rueckmeldung_Eingefahren As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos_Ausgefahren As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_Pos_Eingefahren As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PME_max_Geschwindigkeit As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos2 As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos1 As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos8 As System.Windows.Forms.Label
+    Friend WithEvents lb_Version_Name As System.Windows.Forms.Label
+    Friend WithEvents lbl_CS_comment_min_Pos As System.Windows.Forms.Label
+    Friend WithEvents lbl_CS_comment_max_Pos As System.Windows.Forms.Label
+    Friend WithEvents lbl_CS_ParA_max_Pos As System.Windows.Forms.Label
+    Friend WithEvents lbl_CS_ParA_min_Pos As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos7 As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos6 As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Pos4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_PME_Pos4 As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Rueckmeldung_VorPosAusgefahren As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_PME_Rueckmeldung_VorPosEingefahren As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_PME_Poti_Einstellung2 As System.Windows.Forms.Label
+    Friend WithEvents cbt_CustSett_Cancel As System.Windows.Forms.Button
+    Friend WithEvents cbt_CustSett_Send As System.Windows.Forms.Button
+    Friend WithEvents nud_PME_Verzoegerung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_PME_Beschleunigung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_PME_Max_Frequenz As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_PME_Rueckmeldung_Ausgefahren As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_PME_Rueckmeldung_Eingefahren As System.Windows.Forms.NumericUpDown
+End Class

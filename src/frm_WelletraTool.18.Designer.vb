@@ -1,0 +1,65 @@
+Partial Class frm_WelletraTool
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb_Bus_SW_B3 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Bus_SW_B2 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Bus_SW_B1 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Bus_SW_B0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents tb_bus_Status_Word As System.Windows.Forms.TextBox
+    Friend WithEvents tb_bus_Control_Word As System.Windows.Forms.TextBox
+    Friend WithEvents cb_Advanced_Bus_Info As System.Windows.Forms.CheckBox
+    Friend WithEvents tb_Systembus_Status As System.Windows.Forms.TextBox
+    Friend WithEvents tb_IW_Type_FC_P999 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_IW_Type_FC_P744 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Type_of_FC As System.Windows.Forms.TextBox
+    Friend WithEvents cb_FC_535E As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_FC_205E As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_type_of_FC As System.Windows.Forms.Label
+    Friend WithEvents lbl_PME_max_Force As System.Windows.Forms.Label
+    Friend WithEvents nud_PME_Max_Force As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txt_IW_PME_max_Force As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_PME_m_Stator_Widerstand As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PME_m_Stator_Widerstand As System.Windows.Forms.Label
+    Friend WithEvents txt_IW_PME_Motor_Parameteridentifikation As System.Windows.Forms.TextBox
+    Friend WithEvents cbo_PME_Motor_Parameteridentifikation As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_PME_Motor_Parameteridentifikation As System.Windows.Forms.Label
+    Friend WithEvents lbl_reason_not_to_start As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents txt_IW_Warning As System.Windows.Forms.TextBox
+    Friend WithEvents txt_IW_Error As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PW_Error As System.Windows.Forms.Label
+    Friend WithEvents txt_IW_Reason_not_to_start As System.Windows.Forms.TextBox
+    Friend WithEvents PB_Einschaltsperre As System.Windows.Forms.PictureBox
+    Friend WithEvents PB_Einschaltbereit As System.Windows.Forms.PictureBox
+    Friend WithEvents PB_FU_laeuft As System.Windows.Forms.PictureBox
+    Friend WithEvents txt_IW_Bus_Out_5 As System.Windows.Forms.TextBox
+    Friend WithEvents Nud_Jog_Position As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cb_option_trust_limiting_switch_off As System.Windows.Forms.CheckBox
+    Friend WithEvents lb_Function_At_Current_Limit_CAS As System.Windows.Forms.Label
+    Friend WithEvents cb_option_trust_limiting_switch_off_CAS As System.Windows.Forms.CheckBox
+    Friend WithEvents LB_Function_Digital_Output As System.Windows.Forms.Label
+    Friend WithEvents cb_option_Digital_Output_In_Position_CAS As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_option_Digital_Output_Error_CAS As System.Windows.Forms.CheckBox
+    Friend WithEvents Nud_Reset_Encoder_Value As System.Windows.Forms.NumericUpDown
+
+    Friend WithEvents lb_Speed_Setpoint_Poti_Analog_Input As System.Windows.Forms.Label
+    Friend WithEvents cb_Option_Poti_Analog_Input As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_option_Digital_Output_Torque_Limit_CAS As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_option_Digital_Output_Torque_Limit As System.Windows.Forms.CheckBox
+End Class
