@@ -32,8 +32,8 @@ Partial Public Class frm_WelletraTool
         End If
 
 
-        tb_s_p.Text = Str(13 * (Day(Now)) * Month(Now) * Year(Now))
-        tb_r_p.Text = Str(13 * (Day(Now)) * Month(Now) * Year(Now) * 3)
+        tb_s_p.Text = Str(13 * (DateAndTime.Day(Now)) * Month(Now) * Year(Now))
+        tb_r_p.Text = Str(13 * (DateAndTime.Day(Now)) * Month(Now) * Year(Now) * 3)
 
         If tab_Main.SelectedIndex = 0 Then
             tab_Com_Config_activ = True

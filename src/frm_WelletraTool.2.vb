@@ -682,8 +682,25 @@ Fehler_aufgetreten:
 
   End Sub
 
+  ''' <summary>
+  ''' Sends a whole number as the two value bytes, split as Convert_Input_W does.
+  ''' </summary>
+  Private Sub WriteParameterW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal Wert As String)
+    Dim msw As String = ""
+    Dim lsw As String = ""
+    Convert_Input_W(Wert, 1, msw, lsw)
+    WriteParameterW(Adresse, Subadresse, msw, lsw)
+  End Sub
+
 #End Region
 
 #End Region
+
+  ''' <summary>
+  ''' After a write timeout: closes the link and leaves the window disconnected.
+  ''' </summary>
+  Private Sub com_port_close()
+    cbt_Serial_Disconnect_Click(Nothing, Nothing)
+  End Sub
 
 End Class

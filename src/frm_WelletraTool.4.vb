@@ -82,11 +82,11 @@ Partial Public Class frm_WelletraTool
 
         ' All four page references are taken by position before any page is removed, because each
         ' Remove shifts the later pages down and a later lookup would return the wrong page.
-        ' Counting from the end assumes the bus, error and help pages are the last three in the
-        ' designer order.
-        Bus_Settings_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 3)
-        Error_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 2)
-        Help_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 1)
+        ' Counting from the end assumes the bus, error and help pages stand just before the
+        ' actuator page, which is last in the designer order.
+        Bus_Settings_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 4)
+        Error_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 3)
+        Help_Tab = Me.tab_Main.TabPages(Me.tab_Main.TabPages.Count - 2)
 
         ' Page 6 must be the actuator settings page in the designer order. Remove only detaches a
         ' page from the tab control, and the field still holds it.

@@ -183,12 +183,6 @@ Partial Public Class frm_WelletraTool
     ''' Dim at class level declares a Private field, visible only inside this class.
     ''' </summary>
     Dim SetPoint1 As SW
-    ''' <summary>
-    ''' WithEvents lets methods declared with Handles ControlWord.&lt;event&gt; run for whatever
-    ''' object this field holds. Assigning a new object moves those handlers to it, and assigning
-    ''' Nothing detaches them.
-    ''' </summary>
-    Friend WithEvents ControlWord As STW
 
 
 End Class
