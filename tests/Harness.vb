@@ -1,0 +1,123 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A serial link to the drive stand-in for one test: a socat pair of pseudo terminals, the
+''' program's end linked under /dev so that SerialPort.GetPortNames lists it, and the stand-in on
+''' the other end with a values file from stubs/ or one the test writes.
+''' </summary>
+Public NotInheritable Class DriveLink
+    Implements IDisposable
+
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Private Shared count As Integer
+    Public ReadOnly PortName As String
+    Private ReadOnly deviceEnd As String
+    Private ReadOnly socat As Process
+    Private drive As Process
+
+    Public Sub New(Optional ByVal extraValues As String = "")
+        count += 1
+        PortName = "/dev/ttyUSB_TordaRioTest" & Process.GetCurrentProcess().Id & "_" & count
+        deviceEnd = Path.Combine(Path.GetTempPath(), Path.GetFileName(PortName) & "_drive")
+        socat = Process.Start("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & deviceEnd)
+        Dim values As String = Path.GetTempFileName()
+        File.WriteAllText(values, File.ReadAllText(Path.Combine(Root, "stubs", "drive-values.txt")) & vbLf & extraValues)
+        While Not (File.Exists(PortName) And File.Exists(deviceEnd))
+            Threading.Thread.Sleep(20)
+        End While
+        drive = Process.Start("mono", """" & Path.Combine(Root, "stubs", "DriveStandIn", "bin", "Debug", "net48", "DriveStandIn.exe") & """ " & deviceEnd & " " & values)
+        Threading.Thread.Sleep(500)
+    End Sub
+
+    ''' <summary>The stand-in stops answering, as a drive whose power is cut.</summary>
+    Public Sub StopDrive()
+        drive.Kill()
+        drive.WaitForExit()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not drive.HasExited Then StopDrive()
+        socat.Kill()
+        socat.WaitForExit()
+    End Sub
+End Class
+
+''' <summary>
+''' The main window for one test, with a timer that closes the message boxes the program shows
+''' and keeps their texts. Private members are reached by name.
+''' </summary>
+Public NotInheritable Class Window
+    Implements IDisposable
+
+    Public ReadOnly Form As New TordaRio.frm_WelletraTool()
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents closer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        Form.Show()
+        Pump(100)
+        closer.Start()
+    End Sub
+
+    Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot Form AndAlso f.Modal Then
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the window handle its messages, timer ticks included, for a while.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Now < until
+    End Sub
+
+    Public Sub Connect(ByVal link As DriveLink)
+        Form.ComboBox_Com_Port.SelectedItem = link.PortName
+        Form.cbt_Serial_Connect.PerformClick()
+    End Sub
+
+    ''' <summary>Pumps until the refresh timer has finished its first pass.</summary>
+    Public Sub WaitForFirstPass()
+        Dim until As Date = Now.AddSeconds(30)
+        While Field("All_values_read") = 0 And Now < until
+            Pump(50)
+        End While
+    End Sub
+
+    Public Property Field(ByVal name As String) As Object
+        Get
+            Return GetType(TordaRio.frm_WelletraTool).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form)
+        End Get
+        Set(ByVal value As Object)
+            GetType(TordaRio.frm_WelletraTool).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Form, value)
+        End Set
+    End Property
+
+    Public Function [Call](ByVal name As String, ParamArray args As Object()) As Object
+        Dim method As MethodInfo = GetType(TordaRio.frm_WelletraTool).GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(m) m.Name = name And m.GetParameters().Length = args.Length)
+        method.Invoke(Form, args)
+        Return args
+    End Function
+
+    ''' <summary>The raw value the drive holds for a parameter, read through the program's own ReadParameterDW.</summary>
+    Public Function Read(ByVal address As Integer, ByVal subaddress As Integer) As Double
+        Return [Call]("ReadParameterDW", address, subaddress, 1, 0.0)(3)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Stop()
+        Form.tim_RefreshValues.Enabled = False
+        If Form.sp_ComConnection.IsOpen Then Form.sp_ComConnection.Close()
+        Form.Dispose()
+    End Sub
+End Class
