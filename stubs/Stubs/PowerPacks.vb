@@ -33,6 +33,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
+        ' The shapes lie behind the other controls of the container's parent.
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            SendToBack()
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             For Each s As Shape In _shapes
