@@ -109,9 +109,9 @@ Public NotInheritable Class Window
         Return args
     End Function
 
-    ''' <summary>The raw value the drive holds for a parameter, read through the program's own ReadParameterDW.</summary>
-    Public Function Read(ByVal address As Integer, ByVal subaddress As Integer) As Double
-        Return [Call]("ReadParameterDW", address, subaddress, 1, 0.0)(3)
+    ''' <summary>A parameter of the drive, read through the program's own ReadParameterDW.</summary>
+    Public Function Read(ByVal address As Integer, ByVal subaddress As Integer, Optional ByVal divisor As Integer = 1) As Double
+        Return [Call]("ReadParameterDW", address, subaddress, divisor, 0.0)(3)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
