@@ -156,7 +156,7 @@ Partial Public Class frm_WelletraTool
     End Sub
 
 
-    Private Sub cbt_Reset_Encoder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Reset_Encoder.MouseClick, cbt_Reset_Encoder_Customer.Click, cbt_Reset_Encoder_Customer.MouseClick
+    Private Sub cbt_Reset_Encoder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Reset_Encoder.MouseClick, cbt_Reset_Encoder_Customer.MouseClick
 
         Reset_encoder_enable = True
 

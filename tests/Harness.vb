@@ -114,6 +114,12 @@ Public NotInheritable Class Window
         Return [Call]("ReadParameterDW", address, subaddress, divisor, 0.0)(3)
     End Function
 
+    ''' <summary>Raises a mouse event on a control, as a press, release or click of the left button.</summary>
+    Public Sub Mouse(ByVal control As Control, ByVal handler As String)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         closer.Stop()
         Form.tim_RefreshValues.Enabled = False
