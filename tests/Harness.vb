@@ -47,13 +47,15 @@ End Class
 
 ''' <summary>
 ''' The main window for one test, with a timer that closes the message boxes the program shows
-''' and keeps their texts. Private members are reached by name.
+''' and keeps their texts, and answers its file dialogs. Private members are reached by name.
 ''' </summary>
 Public NotInheritable Class Window
     Implements IDisposable
 
     Public ReadOnly Form As New TordaRio.frm_WelletraTool()
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The file a file dialog is answered with; while Nothing, it is closed like a message.</summary>
+    Public FileToChoose As String
     Private WithEvents closer As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -64,7 +66,12 @@ Public NotInheritable Class Window
 
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f IsNot Form AndAlso f.Modal Then
+            Dim accept As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save" Or b.Text = "Open")
+            If f IsNot Form AndAlso f.Modal AndAlso accept IsNot Nothing AndAlso FileToChoose IsNot Nothing Then
+                Dim label As Label = f.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
+                f.Controls.OfType(Of ComboBox)().First(Function(c) Math.Abs(c.Top - label.Top) < 10).Text = FileToChoose
+                accept.PerformClick()
+            ElseIf f IsNot Form AndAlso f.Modal Then
                 Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
                 f.Close()
@@ -82,6 +89,7 @@ Public NotInheritable Class Window
     End Sub
 
     Public Sub Connect(ByVal link As DriveLink)
+        Form.tab_Main.SelectedTab = Form.pg_Connection
         Form.ComboBox_Com_Port.SelectedItem = link.PortName
         Form.cbt_Serial_Connect.PerformClick()
     End Sub

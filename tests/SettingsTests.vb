@@ -120,7 +120,9 @@ Public Class SettingsTests
             Assert.Equal(7872.0 - 512 + 32, w.Read(613, 54, 1000))
             Assert.Equal(8.0, w.Read(613, 21, 1000))
 
+            w.Form.tab_Main.SelectedTab = w.Form.pg_Connection
             w.Form.cbt_Serial_Disconnect.PerformClick()
+            Assert.False(w.Form.sp_ComConnection.IsOpen)
             w.Form.cb_option_acceleration.Checked = True
             w.Form.cb_PROFINET.Checked = False
             w.Form.cb_option_Digital_Output_Brake.Checked = False
