@@ -31,9 +31,13 @@ Partial Public Class frm_WelletraTool
         End If
     End Sub
 
+    ''' <summary>
+    ''' The box checked last, by Connect from the type it reads or on the actuator page, gives the
+    ''' drive type.
+    ''' </summary>
     Private Sub cb_FC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_FC_205E.CheckedChanged, cb_FC_535E.CheckedChanged
-        If cb_FC_205E.Checked = True Then Type_of_FC = 2
-        If cb_FC_535E.Checked = True Then Type_of_FC = 5
+        If sender Is cb_FC_205E And cb_FC_205E.Checked = True Then Type_of_FC = 2
+        If sender Is cb_FC_535E And cb_FC_535E.Checked = True Then Type_of_FC = 5
     End Sub
 
 #End Region
