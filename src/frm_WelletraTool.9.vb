@@ -195,6 +195,9 @@ Partial Public Class frm_WelletraTool
         '------------------------------------------------------------------------------------------------------
         '   Serial Connection
         '-------------------------------------------------------------------------------------------------------
+        ' Mono raises Enter again whenever the focus moves between controls of this page, which
+        ' would wipe the chosen port before Connect; only an entry from outside rebuilds the list.
+        If pg_Connection.ContainsFocus Then Exit Sub
         ComboBox_Com_Port.Items.Clear()
         ' The list is rebuilt each time the page is entered, so ports added since then are
         ' offered, and Clear before AddRange keeps names from repeating. With no ports the list is

@@ -10,9 +10,10 @@ values="$(realpath "${1:-stubs/drive-values.txt}")"
 dotnet build src/TordaRio.vbproj
 dotnet build stubs/DriveStandIn/DriveStandIn.vbproj
 out="$PWD/stubs/DriveStandIn/bin/Debug/net48"
+rm -f /dev/ttyUSB_TordaRio /tmp/ttyTordaRioDrive
 socat pty,raw,echo=0,link=/dev/ttyUSB_TordaRio pty,raw,echo=0,link=/tmp/ttyTordaRioDrive &
 socat_pid=$!
-trap 'kill $socat_pid ${drive_pid:-} 2>/dev/null' EXIT
+trap 'kill $socat_pid ${drive_pid:-} 2>/dev/null; rm -f /dev/ttyUSB_TordaRio /tmp/ttyTordaRioDrive' EXIT
 while [ ! -e /tmp/ttyTordaRioDrive ] || [ ! -e /dev/ttyUSB_TordaRio ]; do sleep 0.1; done
 mono "$out/DriveStandIn.exe" /tmp/ttyTordaRioDrive "$values" &
 drive_pid=$!

@@ -42,6 +42,8 @@ Public NotInheritable Class DriveLink
         If Not drive.HasExited Then StopDrive()
         socat.Kill()
         socat.WaitForExit()
+        File.Delete(PortName)
+        File.Delete(deviceEnd)
     End Sub
 End Class
 
@@ -90,7 +92,10 @@ Public NotInheritable Class Window
 
     Public Sub Connect(ByVal link As DriveLink)
         Form.tab_Main.SelectedTab = Form.pg_Connection
+        Form.Activate()
+        Form.ComboBox_Com_Port.Focus()
         Form.ComboBox_Com_Port.SelectedItem = link.PortName
+        Form.cbt_Serial_Connect.Focus()
         Form.cbt_Serial_Connect.PerformClick()
     End Sub
 
