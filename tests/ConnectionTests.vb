@@ -95,4 +95,22 @@ Public Class ConnectionTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SilentDriveOnAWriteClosesTheLink()
+        Using link As New DriveLink(), w As New Window()
+            w.Connect(link)
+            w.WaitForFirstPass()
+            w.Field("password_level") = 2
+            w.Form.tab_Main.SelectedTab = w.Form.pg_CustomerAdvancedSettings
+            w.Form.tim_RefreshValues.Enabled = False
+            link.StopDrive()
+            w.Form.nud_PME_Parameter_Wert.Value = 1
+            w.Form.cbt_CustAdvSett_Send_Special_Parameter_W.PerformClick()
+            Assert.Contains("Timeout serial communication (WriteW). Check connection V1", w.Messages)
+            Assert.False(w.Form.sp_ComConnection.IsOpen)
+            Assert.True(w.Form.cbt_Serial_Connect.Enabled)
+            Assert.True(w.Form.pb_Disconnected.Visible)
+        End Using
+    End Sub
+
 End Class
