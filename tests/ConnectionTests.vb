@@ -100,7 +100,7 @@ Public Class ConnectionTests
         Using link As New DriveLink(), w As New Window()
             w.Connect(link)
             w.WaitForFirstPass()
-            w.Field("password_level") = 2
+            w.SetLevel(2)
             w.Form.tab_Main.SelectedTab = w.Form.pg_CustomerAdvancedSettings
             w.Form.tim_RefreshValues.Enabled = False
             link.StopDrive()

@@ -50,8 +50,7 @@ Public Class FileTests
     <Fact>
     Public Sub IpSetWritesTheAddressAndMaskBack()
         Using link As New DriveLink("746 0 5400" & vbLf & "160 0 1" & vbLf & "161 0 255"), w As New Window()
-            w.Field("password_level") = 8
-            w.Form.tb_password.Text = "x"
+            w.SetLevel(8)
             w.Connect(link)
             w.WaitForFirstPass()
             w.Form.cb_Bus_Controlled.Checked = True

@@ -90,6 +90,12 @@ Public NotInheritable Class Window
         Loop While Now < until
     End Sub
 
+    ''' <summary>Sets the access level as the test's own step (no password is used) and lets the password box's handler see it.</summary>
+    Public Sub SetLevel(ByVal level As Integer)
+        Field("password_level") = level
+        Form.tb_password.Text = "x"
+    End Sub
+
     Public Sub Connect(ByVal link As DriveLink)
         Form.tab_Main.SelectedTab = Form.pg_Connection
         Form.Activate()

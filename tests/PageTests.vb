@@ -32,8 +32,7 @@ Public Class PageTests
     <Fact>
     Public Sub LevelEightAddsTheActuatorPageLastAndTheResetTakesItAway()
         Using w As New Window()
-            w.Field("password_level") = 8
-            w.Form.tb_password.Text = "x"
+            w.SetLevel(8)
             Assert.Same(w.Form.pg_CylinderSettings, w.Form.tab_Main.TabPages(5))
             w.Form.tab_Main.SelectedIndex = 5
             Assert.Equal(5, w.Form.tab_Main.SelectedIndex)

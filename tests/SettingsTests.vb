@@ -3,8 +3,7 @@ Public Class SettingsTests
     ''' <summary>At access level 8, connected to the stand-in, after the first pass.</summary>
     Private Function Open(ByVal link As DriveLink) As Window
         Dim w As New Window()
-        w.Field("password_level") = 8
-        w.Form.tb_password.Text = "x"
+        w.SetLevel(8)
         w.Connect(link)
         w.WaitForFirstPass()
         Return w

@@ -3,8 +3,7 @@ Public Class ViewTests
     <Fact>
     Public Sub EveryPageShowsLabelledFieldsThatDoNotOverlap()
         Using w As New Window()
-            w.Field("password_level") = 8
-            w.Form.tb_password.Text = "x"
+            w.SetLevel(8)
             w.Form.cb_Bus_Controlled.Checked = True
             Assert.Equal(7, w.Form.tab_Main.TabCount)
             For Each page As TabPage In w.Form.tab_Main.TabPages
