@@ -195,9 +195,10 @@ Partial Public Class frm_WelletraTool
         '------------------------------------------------------------------------------------------------------
         '   Serial Connection
         '-------------------------------------------------------------------------------------------------------
-        ' Mono raises Enter again whenever the focus moves between controls of this page, which
-        ' would wipe the chosen port before Connect; only an entry from outside rebuilds the list.
-        If pg_Connection.ContainsFocus Then Exit Sub
+        ' Mono raises Enter again when a control of this page is clicked, also after a message box
+        ' while the window lacks the focus, which would wipe the chosen port before Connect. Only
+        ' the page's own selection (start, tab change), with no control of it active, rebuilds the list.
+        If pg_Connection.Contains(ActiveControl) Then Exit Sub
         ComboBox_Com_Port.Items.Clear()
         ' The list is rebuilt each time the page is entered, so ports added since then are
         ' offered, and Clear before AddRange keeps names from repeating. With no ports the list is

@@ -69,16 +69,18 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
-    Public Sub ConnectOnMissingPortShowsMessageAndStaysDisconnected()
-        Using w As New Window()
-            w.Form.ComboBox_Com_Port.Items.Add("/dev/ttyUSB_TordaRioMissing")
-            w.Form.ComboBox_Com_Port.SelectedItem = "/dev/ttyUSB_TordaRioMissing"
+    Public Sub FailedConnectShowsMessageAndTheNextConnectWorks()
+        Using link As New DriveLink(), w As New Window()
+            w.Form.cbt_Serial_Connect.Select()
             w.Form.cbt_Serial_Connect.PerformClick()
             w.Pump(300)
             Assert.False(w.Form.sp_ComConnection.IsOpen)
             Assert.True(w.Form.cbt_Serial_Connect.Enabled)
             Assert.False(w.Form.cbt_Serial_Disconnect.Enabled)
-            Assert.StartsWith("Could not open Serial-Connection", Assert.Single(w.Messages))
+            Assert.StartsWith("Could not open Serial-Connection on COM-Port ''", Assert.Single(w.Messages))
+            w.Connect(link)
+            Assert.True(w.Form.sp_ComConnection.IsOpen)
+            Assert.Equal(5, w.Field("Type_of_FC"))
         End Using
     End Sub
 

@@ -96,12 +96,12 @@ Public NotInheritable Class Window
         Form.tb_password.Text = "x"
     End Sub
 
+    ''' <summary>Picks the port and presses Connect. Select moves the focus as a mouse press does, so the page's Enter comes as in use.</summary>
     Public Sub Connect(ByVal link As DriveLink)
         Form.tab_Main.SelectedTab = Form.pg_Connection
-        Form.Activate()
-        Form.ComboBox_Com_Port.Focus()
+        Form.ComboBox_Com_Port.Select()
         Form.ComboBox_Com_Port.SelectedItem = link.PortName
-        Form.cbt_Serial_Connect.Focus()
+        Form.cbt_Serial_Connect.Select()
         Form.cbt_Serial_Connect.PerformClick()
     End Sub
 
