@@ -94,6 +94,9 @@ Partial Public Class frm_WelletraTool
         Me.tab_Main.TabPages.Remove(WELLETRA_Actuator_Settings_Tab)
 
         Me.tab_Main.TabPages.Remove(Bus_Settings_Tab)
+        ' The page handler also puts the day's values behind the password in place, so it runs once
+        ' here for a password typed before the first change of page.
+        tab_Main_SelectedIndexChanged(tab_Main, e)
 
 ' This is also where errors land, and nothing is logged or shown to the user.
 ErrorHandler:

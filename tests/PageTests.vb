@@ -13,8 +13,12 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub WrongOrEmptyPasswordGivesNoAccessAndTheRefusedPageStaysClosed()
+    Public Sub DaysPasswordWorksFromTheStartAndAWrongOrEmptyOneGivesNoAccess()
         Using w As New Window()
+            ' The entry is the value the form itself shows in tb_s_p, typed before any change of page.
+            w.Form.tb_password.Text = Trim(w.Form.tb_s_p.Text)
+            Assert.Equal(2, w.Field("password_level"))
+            w.Field("password_level") = 0
             w.Form.tb_password.Text = "1"
             w.Form.tb_password.Text = ""
             Assert.Equal(0, w.Field("password_level"))
