@@ -13,6 +13,18 @@ Public Class ViewTests
                 AssertLaidOut(page)
             Next
             AssertLaidOut(w.Form)
+            ' Two states the code shows on demand: eight programmed positions move both end
+            ' positions into the column of positions, and a bus with network addresses shows the
+            ' address rows beside the control and status words.
+            w.Form.cb_8_prog_positions.Checked = True
+            w.Form.tab_Main.SelectedTab = w.Form.pg_CustomerSettings
+            AssertLaidOut(w.Form.pg_CustomerSettings)
+            w.Form.cb_FC_205E.Checked = True
+            w.Form.cb_PROFINET.Checked = True
+            w.Form.cb_Advanced_Bus_Info.Checked = True
+            w.Form.tab_Main.SelectedTab = w.Form.pg_BusParameter
+            Assert.True(w.Form.cbt_IP_Set.Visible)
+            AssertLaidOut(w.Form.pg_BusParameter)
         End Using
     End Sub
 
