@@ -3,8 +3,8 @@ Partial Public Class frm_WelletraTool
 
     Private Sub tim_RefreshValues_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim_RefreshValues.Tick
         ' Any runtime error, such as CDbl on an empty box or a combo index out of range, jumps to
-        ' the end of the sub; values already written this tick stay, and the remaining reads are
-        ' skipped.
+        ' the end of the sub; values already written this tick stay, the remaining reads are
+        ' skipped, the error is shown, and polling goes on while the port is open.
         On Error GoTo Lbl_Error
         Dim locvalue As Double, locpoint As Point, szselected As Drawing.Size
         ' Counts ticks since the counter was last zero; with password_reset_value 3, the fifth
@@ -1030,6 +1030,11 @@ Partial Public Class frm_WelletraTool
 
 ' Both the normal path and any runtime error end here.
 Lbl_Error:
+        If Err.Number <> 0 Then
+            tim_RefreshValues.Enabled = False
+            fctErrorHandler(Me.Name, "tim_RefreshValues_Tick")
+            tim_RefreshValues.Enabled = sp_ComConnection.IsOpen
+        End If
     End Sub
 
 End Class

@@ -475,7 +475,7 @@ Fehler_aufgetreten:
 
       While ((QBCC_schreiben(0) = QBCS_Byte1) And (QBCC_schreiben(1) = QBCS_Byte2) And (QBCC_schreiben(2) = QBCS_Byte3) And
              (QBCC_schreiben(4) = QBCS_Byte5) And (QBCC_schreiben(5) = QBCS_Byte6) And (QBCC_schreiben(6) = QBCS_Byte7) And
-             (QBCC_schreiben(15) = SUM)) = 0
+             (QBCC_schreiben(15) = SUM)) = 0 And sp_ComConnection.IsOpen And data_transfer_disabeled = False
 
         For i = 0 To 10
           qc = qc + 1 + 25
@@ -621,7 +621,7 @@ Fehler_aufgetreten:
 
       While ((QBCC_schreiben(0) = QBCS_Byte1) And (QBCC_schreiben(1) = QBCS_Byte2) And (QBCC_schreiben(2) = QBCS_Byte3) And
              (QBCC_schreiben(4) = QBCS_Byte5) And (QBCC_schreiben(5) = QBCS_Byte6) And (QBCC_schreiben(6) = QBCS_Byte7) And
-             (QBCC_schreiben(13) = SUM)) = 0
+             (QBCC_schreiben(13) = SUM)) = 0 And sp_ComConnection.IsOpen And data_transfer_disabeled = False
         For i = 0 To 10
           qc = qc + 1 + 25
 

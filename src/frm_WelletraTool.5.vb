@@ -169,6 +169,7 @@ Partial Public Class frm_WelletraTool
         WriteParameterDW(615, 0, byte_1, byte_2, byte_3, byte_4)
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustSett_Send_Click")
 
     End Sub
 
@@ -230,6 +231,7 @@ Fehler_Behandlung:
         nud_PME_Pos8.Value = txt_IW_PME_Pos8.Text
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustSett_Cancel_Click")
 
     End Sub
 
@@ -389,6 +391,7 @@ Fehler_Behandlung:
         WriteParameterDW(613, 21, byte_1, byte_2, byte_3, byte_4)
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustAdvSett_Send_Click")
     End Sub
 
     Private Sub cbt_CustAdvSett_Send_Special_Parameter_DW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send_Special_Parameter_DW.Click
@@ -413,6 +416,7 @@ Fehler_Behandlung:
         End If
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustAdvSett_Send_Special_Parameter_DW_Click")
     End Sub
 
     Private Sub cbt_CustAdvSett_Send_Special_Parameter_W_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send_Special_Parameter_W.Click
@@ -428,6 +432,7 @@ Fehler_Behandlung:
         End If
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustAdvSett_Send_Special_Parameter_W_Click")
     End Sub
 
     Private Sub cbt_CustAdvSett_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Cancel.Click
@@ -469,6 +474,7 @@ Fehler_Behandlung:
         cbo_PME_Motor_Parameteridentifikation.SelectedText = txt_IW_PME_Motor_Parameteridentifikation.Text
 
 Fehler_Behandlung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_CustAdvSett_Cancel_Click")
     End Sub
 
     Private Sub cb_Actual_Bus_Value1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Actual_Bus_Value1.SelectedIndexChanged

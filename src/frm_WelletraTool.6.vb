@@ -225,6 +225,7 @@ Error_Trap:
 
 
 Error_Trap:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_BusPara_Cancel_Click")
     End Sub
 
     ''' <summary>
@@ -305,11 +306,10 @@ Error_Trap:
         ' at once, writes parameter 610 and re-reads parameter 746, all before parameter 600 is
         ' decided.
         ReadParameterDW(509, 0, 1, cb_IW_Source_Controlword.SelectedIndex)
-        ' The setpoint test reads the cb_IW_ setpoint combos, which this method does not refresh,
-        ' so it sees the values they held before this send. Parameter 600 gets 2 when the device
-        ' source index is 3 or above and any of them is 1, otherwise 1; e.g. source 4 with
-        ' setpoint 2 at index 1 gives 2.
-        If cb_IW_Source_Controlword.SelectedIndex >= 3 And (cb_IW_Bus_Setpoint1.SelectedIndex = 1 Or cb_IW_Bus_Setpoint2.SelectedIndex = 1 Or cb_IW_Bus_Setpoint3.SelectedIndex = 1) Then
+        ' The setpoint test reads the setpoints this send has just written. Parameter 600 gets 2
+        ' when the device source index is 3 or above and any of them is 1, otherwise 1; e.g.
+        ' source 4 with setpoint 2 at index 1 gives 2.
+        If cb_IW_Source_Controlword.SelectedIndex >= 3 And (cb_BusSetPoint_1.SelectedIndex = 1 Or cb_BusSetPoint_2.SelectedIndex = 1 Or cb_BusSetPoint_3.SelectedIndex = 1) Then
             WriteParameterW(600, 0, 2)
         Else
             WriteParameterW(600, 0, 1)
@@ -321,6 +321,7 @@ Error_Trap:
 
 
 Error_Trap:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_BusPara_Send_Click")
     End Sub
 
     ''' <summary>

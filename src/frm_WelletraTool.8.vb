@@ -5,9 +5,8 @@ Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
     Private Sub cbt_WelletraSett_Send_Click(sender As Object, e As EventArgs) Handles cbt_WelletraSett_Send.Click
-        ' Any runtime error jumps straight to the end with no message. Parameters already written
-        ' stay on the converter and the rest are not sent. This includes a field being unchanged
-        ' and a CShort overflow.
+        ' Any runtime error, such as a CShort overflow, jumps straight to the end, where it is
+        ' shown. Parameters already written stay on the converter and the rest are not sent.
         On Error GoTo fehlermeldung
 
         Dim Wert_1W As String = ""
@@ -206,6 +205,7 @@ Partial Public Class frm_WelletraTool
         ' line skips it.
         Transfer_Version_Optionpackets()
 fehlermeldung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_WelletraSett_Send_Click")
     End Sub
     ''' <summary>
     ''' Re-raises CheckedChanged on the option checkboxes without changing their final state.
@@ -296,6 +296,7 @@ fehlermeldung:
         nud_ParA_Bremsenwiderstand_Leistung.Value = txt_IW_ParA_Bremsenwiderstand_Leistung.Text
 
 fehlermeldung:
+        If Err.Number <> 0 Then fctErrorHandler(Me.Name, "cbt_WelletraSett_Cancel_Click")
     End Sub
     Private Sub Convert_Input_W(ByVal Eingabewert As String,
                                   ByVal Faktor As Integer,

@@ -98,7 +98,21 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
-    Public Sub SilentDriveOnAWriteClosesTheLink()
+    Public Sub ARefreshErrorIsShownAndPollingGoesOn()
+        Using link As New DriveLink("546 0 99"), w As New Window()
+            w.Connect(link)
+            w.Pump(1500)
+            Assert.StartsWith("Es ist ein Fehler aufgetreten", w.Messages.Last())
+            w.Call("WriteParameterW", 546, 0, "0")
+            w.WaitForFirstPass()
+            Assert.Equal(1, w.Field("All_values_read"))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("cbt_CustAdvSett_Send_Special_Parameter_W", "Timeout serial communication (WriteW). Check connection V1", "Übertragung ""Schreiben 2 Byte"" nicht ok")>
+    <InlineData("cbt_CustAdvSett_Send_Special_Parameter_DW", "Timeout serial communication (WriteDW). Check connection", "Übertragung ""Schreiben 4 Byte"" nicht ok")>
+    Public Sub SilentDriveOnAWriteClosesTheLink(ByVal send As String, ByVal timeout As String, ByVal failed As String)
         Using link As New DriveLink(), w As New Window()
             w.Connect(link)
             w.WaitForFirstPass()
@@ -107,8 +121,9 @@ Public Class ConnectionTests
             w.Form.tim_RefreshValues.Enabled = False
             link.StopDrive()
             w.Form.nud_PME_Parameter_Wert.Value = 1
-            w.Form.cbt_CustAdvSett_Send_Special_Parameter_W.PerformClick()
-            Assert.Contains("Timeout serial communication (WriteW). Check connection V1", w.Messages)
+            CType(w.Form.Controls.Find(send, True)(0), Button).PerformClick()
+            Assert.Contains(timeout, w.Messages)
+            Assert.Equal(failed, w.Messages.Last())
             Assert.False(w.Form.sp_ComConnection.IsOpen)
             Assert.True(w.Form.cbt_Serial_Connect.Enabled)
             Assert.True(w.Form.pb_Disconnected.Visible)

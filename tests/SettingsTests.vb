@@ -15,6 +15,8 @@ Public Class SettingsTests
             w.Form.tab_Main.SelectedTab = w.Form.pg_CustomerSettings
             w.Pump(1500)
             Assert.Equal("1", w.Form.txt_IW_PME_Beschleunigung.Text)
+            w.Form.cbt_CustSett_Cancel.PerformClick()
+            Assert.Equal(40D, w.Form.nud_PME_Pos2.Value)
             w.Form.nud_PME_Beschleunigung.Value = 2D
             w.Form.nud_PME_Pos_Eingefahren.Value = 30D
             Assert.Equal(Color.Yellow, w.Form.nud_PME_Beschleunigung.BackColor)
@@ -62,17 +64,21 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub BusSendCancelAndAdvancedInfo()
-        Using link As New DriveLink(), w As Window = Open(link)
+        Using link As New DriveLink("509 0 3"), w As Window = Open(link)
             w.Form.cb_Bus_Controlled.Checked = True
             w.Form.tab_Main.SelectedTab = w.Form.pg_BusParameter
             w.Pump(1500)
             Assert.True(w.Form.cbt_BusPara_Send.Enabled)
+            w.Form.cb_Source_Controlword.SelectedIndex = 3
+            w.Form.cb_BusSetPoint_1.SelectedIndex = 1
             w.Form.cb_BusSetPoint_2.SelectedIndex = 22
             w.Form.cb_Actual_Bus_Value1.SelectedIndex = 7
             Assert.Equal(0, w.Form.cb_Actual_Bus_Value1.SelectedIndex)
             w.Form.cbt_BusPara_Send.PerformClick()
             Assert.Equal(22.0, w.Read(547, 0))
             Assert.Equal(22.0, w.Read(613, 27))
+            ' Setpoint 1 at index 1, just sent, with source 3: parameter 600 is 2.
+            Assert.Equal(2.0, w.Read(600, 0))
             w.Pump(1500)
             Assert.Equal(22, w.Form.cb_IW_Bus_Setpoint2.SelectedIndex)
             w.Form.cb_BusSetPoint_2.SelectedIndex = 21
@@ -103,6 +109,11 @@ Public Class SettingsTests
             w.Form.cbt_Werkseinstellung_programmieren.PerformClick()
             Assert.Equal(1.0, w.Read(523, 0))
             Assert.Empty(w.Messages)
+            ' 330 times 100 does not fit the word: the send stops there and says so.
+            w.Form.nud_ParA_Bremsenwiderstand_Leistung.Value = 330
+            w.Form.cbt_WelletraSett_Send.PerformClick()
+            Assert.StartsWith("Es ist ein Fehler aufgetreten", Assert.Single(w.Messages))
+            Assert.Equal(Color.Yellow, w.Form.nud_ParA_Bremsenwiderstand_Leistung.BackColor)
         End Using
     End Sub
 
