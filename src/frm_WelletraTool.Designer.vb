@@ -840,12 +840,12 @@ Partial Class frm_WelletraTool
         Me.tab_Main.SuspendLayout()
         Me.pg_Connection.SuspendLayout()
         CType(Me.NUD_Reset_Encoder_Value_Customer, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
+        Me.InitializeStatusAndConnection()
+        Me.InitializeCustomerPages()
+        Me.InitializeBusPage()
+        Me.InitializeErrorsPage()
+        Me.InitializeHelpPage()
+        Me.InitializeActuatorPage()
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Partial Class frm_WelletraTool
     'HINWEIS: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     '        Das Bearbeiten ist mit dem Windows Form-Designer möglich. Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeStatusAndConnection()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.pg_CustomerSettings.SuspendLayout()
         CType(Me.nud_PME_Frequenz_extended_position, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -4,7 +4,7 @@ Partial Class frm_WelletraTool
     'HINWEIS: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich. Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeBusPage()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.tb_Bus_SW_B13.Name = "tb_Bus_SW_B13"
         Me.tb_Bus_SW_B13.ReadOnly = True

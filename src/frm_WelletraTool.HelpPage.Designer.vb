@@ -5,7 +5,7 @@ Partial Class frm_WelletraTool
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeHelpPage()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.TextBox54.BackColor = System.Drawing.SystemColors.ActiveBorder
         resources.ApplyResources(Me.TextBox54, "TextBox54")

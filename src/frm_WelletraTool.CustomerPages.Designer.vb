@@ -5,7 +5,7 @@ Partial Class frm_WelletraTool
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeCustomerPages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.nud_PME_Rueckmeldung_VorPosEingefahren.DecimalPlaces = 3
         resources.ApplyResources(Me.nud_PME_Rueckmeldung_VorPosEingefahren, "nud_PME_Rueckmeldung_VorPosEingefahren")

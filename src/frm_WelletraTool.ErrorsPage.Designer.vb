@@ -5,7 +5,7 @@ Partial Class frm_WelletraTool
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeErrorsPage()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.cb_IW_Actual_Bus_Value3.Items.AddRange(New Object() {resources.GetString("cb_IW_Actual_Bus_Value3.Items"), resources.GetString("cb_IW_Actual_Bus_Value3.Items1"), resources.GetString("cb_IW_Actual_Bus_Value3.Items2"), resources.GetString("cb_IW_Actual_Bus_Value3.Items3"), resources.GetString("cb_IW_Actual_Bus_Value3.Items4"), resources.GetString("cb_IW_Actual_Bus_Value3.Items5"), resources.GetString("cb_IW_Actual_Bus_Value3.Items6"), resources.GetString("cb_IW_Actual_Bus_Value3.Items7"), resources.GetString("cb_IW_Actual_Bus_Value3.Items8"), resources.GetString("cb_IW_Actual_Bus_Value3.Items9"), resources.GetString("cb_IW_Actual_Bus_Value3.Items10"), resources.GetString("cb_IW_Actual_Bus_Value3.Items11"), resources.GetString("cb_IW_Actual_Bus_Value3.Items12"), resources.GetString("cb_IW_Actual_Bus_Value3.Items13")})
         resources.ApplyResources(Me.cb_IW_Actual_Bus_Value3, "cb_IW_Actual_Bus_Value3")

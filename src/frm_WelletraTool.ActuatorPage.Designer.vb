@@ -5,7 +5,7 @@ Partial Class frm_WelletraTool
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeActuatorPage()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_WelletraTool))
         Me.txt_IW_ParA_Bremsenwiderstand_Leistung.ShortcutsEnabled = False
         Me.txt_IW_ParA_Bremsenwiderstand_Leistung.TabStop = False
