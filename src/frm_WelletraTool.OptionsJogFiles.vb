@@ -88,7 +88,7 @@ Partial Public Class frm_WelletraTool
 
     Private Sub cb_8_prog_positions_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_8_prog_positions.CheckedChanged
         If cb_8_prog_positions.Checked = True Then
-            S8_position_Click()
+            show_8_positions()
         Else
             no_8_positions()
         End If
@@ -202,7 +202,7 @@ Partial Public Class frm_WelletraTool
         If sender Is btnJogLeft Or sender Is btnJogRight Then speed = Val(tb_speed_fast.Text)
         If sender Is btnJogLeft Or sender Is btnJogLeft_slow Then speed = -speed
 
-        SetPoint1.value1 = CShort(speed / Val(txt_IW_PME_max_Frequenz.Text) * 16384)
+        SetPoint1.Value = CShort(speed / Val(txt_IW_PME_max_Frequenz.Text) * 16384)
         ControlWord.Bit0 = True
         jog_mode_active = True
         tim_RefreshValues.Interval = FastInterval
@@ -215,7 +215,7 @@ Fehler_Behandlung:
 
     Private Sub StopToJog()
         ControlWord = New STW(True)
-        SetPoint1.value1 = 0
+        SetPoint1.Value = 0
         jog_mode_active = False
         tim_RefreshValues.Interval = NormalInterval
     End Sub

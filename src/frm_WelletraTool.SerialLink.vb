@@ -1,8 +1,4 @@
 Option Explicit On
-Imports System.IO          ' Bibliothek für den Zugriff auf den seriellen Port mit dem Objekt "SerialPort"
-Imports System.IO.Ports
-Imports System.Threading
-Imports Microsoft.VisualBasic.PowerPacks
 
 Partial Public Class frm_WelletraTool
   Inherits System.Windows.Forms.Form
@@ -24,10 +20,9 @@ Partial Public Class frm_WelletraTool
   Private tab_Welletra_Settings_activ As Boolean = False         ' Flag zeigt an ob der Karteireiter ausgewählt ist
   Private tab_Welletra_Settings_was_read As Boolean = False
   ''' <summary>
-  ''' Untyped. It is compared with a count of changes in the clock's seconds value, not with
-  ''' milliseconds.
+  ''' It is compared with a count of changes in the clock's seconds value, not with milliseconds.
   ''' </summary>
-  Private Serial_Time_Out_Time = 7
+  Private Serial_Time_Out_Time As Integer = 7
   Private option_value As Integer = 0
   Private option_value_1 As Integer = 0
   Private option_value_vfc As Integer = 0
@@ -102,8 +97,8 @@ Partial Public Class frm_WelletraTool
           WriteParameterW(&H1E1, 4, 2) ' CMD_FC_205E(0) = &H1E1 ' Auswahl Ansteuerung FC 205er & 525er Standard 
         End If
         ' With Divisor 10000, a raw 500000 reads as 50. Torque is scaled by 1000.
-        ReadParameterDW(613, 23, 1 * 10000, WELLETRA_MAX_Frequency)
-        ReadParameterDW(613, 24, 1 * 1000, WELLETRA_MAX_Torque)
+        ReadParameterDW(613, 23, 10000, WELLETRA_MAX_Frequency)
+        ReadParameterDW(613, 24, 1000, WELLETRA_MAX_Torque)
         ' 0 means not read: the field starts at 0, and a timed-out read leaves it unchanged.
         If WELLETRA_MAX_Frequency > 0 Then
           If nud_PME_Max_Frequenz.Value > WELLETRA_MAX_Frequency Then
@@ -189,13 +184,12 @@ L0:
   Private Sub ReadParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal Divisor As Integer, ByRef Parameterwert As Double)
 
     Dim QBCC_lesen(100) As Byte ' Empfangsbuffer für 4 Byte Read
-    Dim i As Integer
-    Dim qc As Integer
+    Dim Received_Byte As Integer
     Dim SUM As Integer
     Dim Time1 As Integer
     Dim Time2 As Integer
-    Dim dummy2 As Integer
-    Dim qc_local As Byte
+    Dim Seconds_Now As Integer
+    Dim CC_Byte As Byte
     Dim QBCS_Byte1 As Byte
     Dim QBCS_Byte2 As Byte
     Dim QBCS_Byte3 As Byte
@@ -215,7 +209,7 @@ L0:
 
 
     If sp_ComConnection.IsOpen = True Then
-      qc_local = 0
+      CC_Byte = 0
       ' Only addresses 150 to 186 get a CC value; all others use 0. Later checks override earlier
       ' ones, so a status in &H1500 to &H15FF gives 128 even after 30 was set. With bus control
       ' checked but no condition met, CC stays 0.
@@ -223,19 +217,19 @@ L0:
         If cb_Bus_Controlled.Checked = True Then
           ' 1536 to &H6FF is &H600 to &H6FF.
           If Type_of_FC = 5 And Val(tb_Systembus_Status.Text) >= 1536 And Val(tb_Systembus_Status.Text) <= &H6FF Then
-            qc_local = 30
+            CC_Byte = 30
           End If
           If Type_of_FC = 2 And cb_Bus_Controlled.Checked = True And (cb_PROFIBUS.Checked = True Or cb_PROFINET.Checked = True) Then
-            qc_local = 30
+            CC_Byte = 30
           End If
           If Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= &H15FF Then
-            qc_local = 128
+            CC_Byte = 128
           End If
         Else ' Terminal Control 
-          qc_local = 20
+          CC_Byte = 20
         End If
       Else
-        qc_local = 0
+        CC_Byte = 0
       End If
 
       ' erzeuge Sendebyte Folge:
@@ -245,7 +239,7 @@ L0:
       QBCS_Byte1 = &H2
       ' The length byte counts the bytes after itself: 16 bytes minus STX and LE gives 14 = &HE.
       QBCS_Byte2 = &HE ' LE = ff bytes
-      QBCS_Byte3 = qc_local ' CC
+      QBCS_Byte3 = CC_Byte ' CC
       ' Adresse is split into high and low byte, and &H10 in the high byte marks a read. For 613:
       ' Int(613 / 256) = 2, so byte 4 is &H12 and byte 5 is 613 - 512 = 101. Adresse must stay
       ' below 4096 so its high byte does not reach the flag bits.
@@ -258,10 +252,10 @@ L0:
       QBCS_Byte10 = 0
       QBCS_Byte11 = 0
       ' Each parameter telegram also carries the current control word and setpoint 1.
-      QBCS_Byte12 = ControlWord.LowByte
-      QBCS_Byte13 = ControlWord.HighByte
-      QBCS_Byte14 = SetPoint1.LowByte
-      QBCS_Byte15 = SetPoint1.HighByte
+      QBCS_Byte12 = ControlWord.HighByte
+      QBCS_Byte13 = ControlWord.LowByte
+      QBCS_Byte14 = SetPoint1.HighByte
+      QBCS_Byte15 = SetPoint1.LowByte
       ' The checksum is the XOR of the first 15 bytes. The reply is checked by the same rule.
       QBCS_Byte16 = QBCS_Byte1 Xor QBCS_Byte2 Xor QBCS_Byte3 Xor QBCS_Byte4 Xor QBCS_Byte5 Xor QBCS_Byte6 Xor QBCS_Byte7 Xor QBCS_Byte8 Xor
                    QBCS_Byte9 Xor QBCS_Byte10 Xor QBCS_Byte11 Xor QBCS_Byte12 Xor QBCS_Byte13 Xor QBCS_Byte14 Xor QBCS_Byte15
@@ -276,11 +270,6 @@ L0:
         While ((QBCC_lesen(0) = QBCS_Byte1) And (QBCC_lesen(1) = QBCS_Byte2) And (QBCC_lesen(2) = QBCS_Byte3) And
            (QBCC_lesen(4) = QBCS_Byte5) And (QBCC_lesen(5) = QBCS_Byte6) And (QBCC_lesen(6) = QBCS_Byte7) And
            (QBCC_lesen(15) = SUM)) = 0 And ((sp_ComConnection.IsOpen) = True)
-
-          qc = 0
-          For i = 0 To 1
-            qc = qc + 1 + 25
-          Next i
 
           Dim SerialWriteBuffer(15) As Byte ' Sendebuffer für 4 Byte Read
 
@@ -307,11 +296,11 @@ L0:
           ' the first pass usually counts one at once, and a limit of 7 gives up after roughly
           ' five to six seconds. The form is blocked while this spins.
           While sp_ComConnection.BytesToRead < 16 And Time2 < Serial_Time_Out_Time
-            dummy2 = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
-            If dummy2 <> Time1 Then
+            Seconds_Now = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
+            If Seconds_Now <> Time1 Then
               Time2 = Time2 + 1
             End If
-            Time1 = dummy2
+            Time1 = Seconds_Now
           End While
           If (Time2 >= Serial_Time_Out_Time) Or sp_ComConnection.IsOpen <> True Then
             error_time_out = 1
@@ -328,8 +317,8 @@ L0:
           ' The last byte read is never XORed into SUM, so for a 16 byte reply SUM covers indexes
           ' 0 to 14 and is compared with the checksum at index 15.
           While sp_ComConnection.BytesToRead <> 0
-            qc = sp_ComConnection.ReadByte
-            QBCC_lesen(Byte_Counter) = CByte(qc)
+            Received_Byte = sp_ComConnection.ReadByte
+            QBCC_lesen(Byte_Counter) = CByte(Received_Byte)
 
             If sp_ComConnection.BytesToRead <> 0 Then
               SUM = SUM Xor QBCC_lesen(Byte_Counter)
@@ -396,13 +385,12 @@ Fehler_aufgetreten:
   Private Sub WriteParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal SW_1W As String, ByVal SW_2W As String, ByVal SW_3W As String, ByVal SW_4W As String)
 
     Dim QBCC_schreiben(100) As Byte ' Empfangsbuffer für 4 Byte Write
-    Dim qc As Integer
-    Dim i As Integer
+    Dim Received_Byte As Integer
     Dim Time1 As Integer
     Dim Time2 As Integer
-    Dim dummy As Integer
+    Dim Seconds_Now As Integer
     Dim SUM As Integer
-    Dim qc_local As Byte
+    Dim CC_Byte As Byte
     Dim QBCS_Byte1 As Byte
     Dim QBCS_Byte2 As Byte
     Dim QBCS_Byte3 As Byte
@@ -432,20 +420,20 @@ Fehler_aufgetreten:
         ' the checkbox says.
         If tab_BusSettings_activ = True Then
           If cb_Bus_Controlled.Checked = True Then
-            qc_local = 30
+            CC_Byte = 30
             If Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= &H15FF Then
-              qc_local = 128
+              CC_Byte = 128
             End If
           Else ' Terminal Control 
-            qc_local = 20
+            CC_Byte = 20
           End If
         Else
-          qc_local = 20
+          CC_Byte = 20
 
         End If
 
       Else
-        qc_local = 0
+        CC_Byte = 0
 
       End If
 
@@ -454,7 +442,7 @@ Fehler_aufgetreten:
 
       QBCS_Byte1 = &H2
       QBCS_Byte2 = &HE ' LE = ff bytes
-      QBCS_Byte3 = qc_local ' CC
+      QBCS_Byte3 = CC_Byte ' CC
       ' &H10 together with &H20 marks a 4 byte write. For 613 the high byte 2 becomes &H32.
       QBCS_Byte4 = CByte(Int(Adresse / 256) Or &H10 Or &H20) '  adds 10 HEX (16 Dezimal) to read_0 = 16
       QBCS_Byte5 = CByte(Adresse - (256 * Int(Adresse / 256)))
@@ -466,20 +454,16 @@ Fehler_aufgetreten:
       QBCS_Byte9 = CByte("&h" & SW_2W)
       QBCS_Byte10 = CByte("&h" & SW_3W)
       QBCS_Byte11 = CByte("&h" & SW_4W)
-      QBCS_Byte12 = ControlWord.LowByte
-      QBCS_Byte13 = ControlWord.HighByte
-      QBCS_Byte14 = SetPoint1.LowByte
-      QBCS_Byte15 = SetPoint1.HighByte
+      QBCS_Byte12 = ControlWord.HighByte
+      QBCS_Byte13 = ControlWord.LowByte
+      QBCS_Byte14 = SetPoint1.HighByte
+      QBCS_Byte15 = SetPoint1.LowByte
       QBCS_Byte16 = QBCS_Byte1 Xor QBCS_Byte2 Xor QBCS_Byte3 Xor QBCS_Byte4 Xor QBCS_Byte5 Xor QBCS_Byte6 Xor QBCS_Byte7 Xor QBCS_Byte8 Xor
                   QBCS_Byte9 Xor QBCS_Byte10 Xor QBCS_Byte11 Xor QBCS_Byte12 Xor QBCS_Byte13 Xor QBCS_Byte14 Xor QBCS_Byte15
 
       While ((QBCC_schreiben(0) = QBCS_Byte1) And (QBCC_schreiben(1) = QBCS_Byte2) And (QBCC_schreiben(2) = QBCS_Byte3) And
              (QBCC_schreiben(4) = QBCS_Byte5) And (QBCC_schreiben(5) = QBCS_Byte6) And (QBCC_schreiben(6) = QBCS_Byte7) And
              (QBCC_schreiben(15) = SUM)) = 0 And sp_ComConnection.IsOpen And data_transfer_disabeled = False
-
-        For i = 0 To 10
-          qc = qc + 1 + 25
-        Next i
 
         Dim SerialWriteBuffer(15) As Byte
         SerialWriteBuffer(0) = QBCS_Byte1
@@ -503,11 +487,11 @@ Fehler_aufgetreten:
           sp_ComConnection.Write(SerialWriteBuffer, 0, 16)
 
           While (sp_ComConnection.IsOpen And sp_ComConnection.BytesToRead < 16) And Time2 < Serial_Time_Out_Time
-            dummy = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
-            If dummy <> Time1 Then
+            Seconds_Now = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
+            If Seconds_Now <> Time1 Then
               Time2 = Time2 + 1
             End If
-            Time1 = dummy
+            Time1 = Seconds_Now
           End While
           If Time2 >= Serial_Time_Out_Time Then
             MsgBox("Timeout serial communication (WriteDW). Check connection")
@@ -518,8 +502,8 @@ Fehler_aufgetreten:
             SUM = 0
             Byte_Counter = 0
             While sp_ComConnection.BytesToRead <> 0
-              qc = sp_ComConnection.ReadByte
-              QBCC_schreiben(Byte_Counter) = CByte(qc)
+              Received_Byte = sp_ComConnection.ReadByte
+              QBCC_schreiben(Byte_Counter) = CByte(Received_Byte)
 
               If sp_ComConnection.BytesToRead <> 0 Then
                 SUM = SUM Xor QBCC_schreiben(Byte_Counter)
@@ -548,13 +532,12 @@ Fehler_aufgetreten:
   Private Sub WriteParameterW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal msw As String, ByVal lsw As String)
 
     Dim QBCC_schreiben(100) As Byte ' Empfangsbuffer für 2 Byte Write
-    Dim qc As Integer
-    Dim i As Integer
+    Dim Received_Byte As Integer
     Dim Time1 As Integer
     Dim Time2 As Integer
-    Dim dummy As Integer
+    Dim Seconds_Now As Integer
     Dim SUM As Integer
-    Dim qc_local As Byte
+    Dim CC_Byte As Byte
     Dim QBCS_Byte1 As Byte
     Dim QBCS_Byte2 As Byte
     Dim QBCS_Byte3 As Byte
@@ -578,21 +561,21 @@ Fehler_aufgetreten:
       If Adresse >= 150 And Adresse <= 186 Then
         If tab_BusSettings_activ = True Then
           If cb_Bus_Controlled.Checked = True Then
-            qc_local = 30
+            CC_Byte = 30
 
             If Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= 5631 Then
-              qc_local = 128
+              CC_Byte = 128
             End If
           Else ' Terminal Control 
-            qc_local = 20
+            CC_Byte = 20
           End If
         Else
-          qc_local = 20
+          CC_Byte = 20
 
         End If
 
       Else
-        qc_local = 0
+        CC_Byte = 0
 
       End If
 
@@ -602,7 +585,7 @@ Fehler_aufgetreten:
       QBCS_Byte1 = &H2
       ' 14 bytes minus STX and LE gives 12 = &HC.
       QBCS_Byte2 = &HC ' LE = Anzahl Parameterbytes=2
-      QBCS_Byte3 = qc_local ' CC
+      QBCS_Byte3 = CC_Byte ' CC
       ' &H20 alone marks a 2 byte write. For 613 the high byte 2 becomes &H22.
       QBCS_Byte4 = CByte(Int(Adresse / 256) Or &H20)
       QBCS_Byte5 = CByte(Adresse - (256 * Int(Adresse / 256)))
@@ -612,21 +595,16 @@ Fehler_aufgetreten:
       ' FF throws.
       QBCS_Byte8 = CByte("&h" & msw)
       QBCS_Byte9 = CByte("&h" & lsw)
-      QBCS_Byte10 = ControlWord.LowByte
-      QBCS_Byte11 = ControlWord.HighByte
-      QBCS_Byte12 = SetPoint1.LowByte
-      QBCS_Byte13 = SetPoint1.HighByte
+      QBCS_Byte10 = ControlWord.HighByte
+      QBCS_Byte11 = ControlWord.LowByte
+      QBCS_Byte12 = SetPoint1.HighByte
+      QBCS_Byte13 = SetPoint1.LowByte
       QBCS_Byte14 = QBCS_Byte1 Xor QBCS_Byte2 Xor QBCS_Byte3 Xor QBCS_Byte4 Xor QBCS_Byte5 Xor QBCS_Byte6 Xor QBCS_Byte7 Xor QBCS_Byte8 Xor
                   QBCS_Byte9 Xor QBCS_Byte10 Xor QBCS_Byte11 Xor QBCS_Byte12 Xor QBCS_Byte13
 
       While ((QBCC_schreiben(0) = QBCS_Byte1) And (QBCC_schreiben(1) = QBCS_Byte2) And (QBCC_schreiben(2) = QBCS_Byte3) And
              (QBCC_schreiben(4) = QBCS_Byte5) And (QBCC_schreiben(5) = QBCS_Byte6) And (QBCC_schreiben(6) = QBCS_Byte7) And
              (QBCC_schreiben(13) = SUM)) = 0 And sp_ComConnection.IsOpen And data_transfer_disabeled = False
-        For i = 0 To 10
-          qc = qc + 1 + 25
-
-        Next i
-
         Dim SerialWriteBuffer(13) As Byte ' Sendebuffer für 2 Byte Write
         SerialWriteBuffer(0) = QBCS_Byte1
         SerialWriteBuffer(1) = QBCS_Byte2
@@ -646,11 +624,11 @@ Fehler_aufgetreten:
           sp_ComConnection.Write(SerialWriteBuffer, 0, 14)
 
           While (sp_ComConnection.IsOpen And sp_ComConnection.BytesToRead < 14) And Time2 < Serial_Time_Out_Time
-            dummy = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
-            If dummy <> Time1 Then
+            Seconds_Now = Microsoft.VisualBasic.DateAndTime.Second(TimeOfDay)
+            If Seconds_Now <> Time1 Then
               Time2 = Time2 + 1
             End If
-            Time1 = dummy
+            Time1 = Seconds_Now
           End While
           If Time2 >= Serial_Time_Out_Time Then
             MsgBox("Timeout serial communication (WriteW). Check connection V1")
@@ -662,8 +640,8 @@ Fehler_aufgetreten:
             SUM = 0
             Byte_Counter = 0
             While sp_ComConnection.BytesToRead <> 0
-              qc = sp_ComConnection.ReadByte
-              QBCC_schreiben(Byte_Counter) = CByte(qc)
+              Received_Byte = sp_ComConnection.ReadByte
+              QBCC_schreiben(Byte_Counter) = CByte(Received_Byte)
 
               If sp_ComConnection.BytesToRead <> 0 Then
                 SUM = SUM Xor QBCC_schreiben(Byte_Counter)

@@ -1,8 +1,3 @@
-Imports System.Reflection
-Imports System.Security.Permissions
-Imports System.Runtime.InteropServices
-Imports System.Windows.Forms
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
@@ -19,11 +14,11 @@ Partial Public Class frm_WelletraTool
     Private Class STW
 
         ''' <summary>
-        ''' New(True) loads a fixed preset. Packed, it gives HighByte() = 126 (Bit1 to Bit6) and
-        ''' LowByte() = 4 (Bit10).
+        ''' New(True) loads a fixed preset. Packed, it gives LowByte() = 126 (Bit1 to Bit6) and
+        ''' HighByte() = 4 (Bit10).
         ''' </summary>
-        Public Sub New(ByVal value1 As Boolean)
-            If value1 Then
+        Public Sub New(ByVal value As Boolean)
+            If value Then
 
                 Bit0 = False
                 Bit1 = True
@@ -45,24 +40,24 @@ Partial Public Class frm_WelletraTool
             End If
         End Sub
 
-#Region "HighByte"
+#Region "LowByte"
         ''' <summary>
         ''' Any nonzero argument sets all of Bit0..Bit7 True, and zero clears them all. The
         ''' argument's individual bits are not mapped. Returns Me so calls can be chained.
         ''' </summary>
-        Public Function HighByte(ByVal value1 As Byte) As STW
-            Me.Bit0 = If(value1 = 0, 0, 1)
-            Me.Bit1 = If(value1 = 0, 0, 1)
-            Me.Bit2 = If(value1 = 0, 0, 1)
-            Me.Bit3 = If(value1 = 0, 0, 1)
-            Me.Bit4 = If(value1 = 0, 0, 1)
-            Me.Bit5 = If(value1 = 0, 0, 1)
-            Me.Bit6 = If(value1 = 0, 0, 1)
-            Me.Bit7 = If(value1 = 0, 0, 1)
+        Public Function LowByte(ByVal value As Byte) As STW
+            Me.Bit0 = If(value = 0, 0, 1)
+            Me.Bit1 = If(value = 0, 0, 1)
+            Me.Bit2 = If(value = 0, 0, 1)
+            Me.Bit3 = If(value = 0, 0, 1)
+            Me.Bit4 = If(value = 0, 0, 1)
+            Me.Bit5 = If(value = 0, 0, 1)
+            Me.Bit6 = If(value = 0, 0, 1)
+            Me.Bit7 = If(value = 0, 0, 1)
             Return Me
         End Function
 
-        Public Function HighByte() As Byte
+        Public Function LowByte() As Byte
             ' BitArray.CopyTo puts element 0 in the least significant bit, so Bit0 has weight 1
             ' and Bit7 has weight 128. For example, only Bit0 and Bit2 set gives 5.
             Dim helpbits As New Collections.BitArray(New Boolean() {Me.Bit0, Me.Bit1, Me.Bit2, Me.Bit3, Me.Bit4, Me.Bit5, Me.Bit6, Me.Bit7})
@@ -74,23 +69,23 @@ Partial Public Class frm_WelletraTool
         End Function
 #End Region
 
-#Region "LowByte"
+#Region "HighByte"
         ''' <summary>
-        ''' Same all-or-nothing rule as HighByte, applied to Bit8..Bit15.
+        ''' Same all-or-nothing rule as LowByte, applied to Bit8..Bit15.
         ''' </summary>
-        Public Function LowByte(ByVal value1 As Byte) As STW
-            Me.Bit8 = If(value1 = 0, 0, 1)
-            Me.Bit9 = If(value1 = 0, 0, 1)
-            Me.Bit10 = If(value1 = 0, 0, 1)
-            Me.Bit11 = If(value1 = 0, 0, 1)
-            Me.Bit12 = If(value1 = 0, 0, 1)
-            Me.Bit13 = If(value1 = 0, 0, 1)
-            Me.Bit14 = If(value1 = 0, 0, 1)
-            Me.Bit15 = If(value1 = 0, 0, 1)
+        Public Function HighByte(ByVal value As Byte) As STW
+            Me.Bit8 = If(value = 0, 0, 1)
+            Me.Bit9 = If(value = 0, 0, 1)
+            Me.Bit10 = If(value = 0, 0, 1)
+            Me.Bit11 = If(value = 0, 0, 1)
+            Me.Bit12 = If(value = 0, 0, 1)
+            Me.Bit13 = If(value = 0, 0, 1)
+            Me.Bit14 = If(value = 0, 0, 1)
+            Me.Bit15 = If(value = 0, 0, 1)
             Return Me
         End Function
 
-        Public Function LowByte() As Byte
+        Public Function HighByte() As Byte
             ' Here Bit8 has weight 1 and Bit15 has weight 128. For example, only Bit10 set gives
             ' 4.
             Dim helpbits As New Collections.BitArray(New Boolean() {Me.Bit8, Me.Bit9, Me.Bit10, Me.Bit11, Me.Bit12, Me.Bit13, Me.Bit14, Me.Bit15})
@@ -102,7 +97,7 @@ Partial Public Class frm_WelletraTool
 #End Region
 
         ''' <summary>
-        ''' Raised only by the Bit0 setter, so HighByte(value) raises it too. The raise inside New
+        ''' Raised only by the Bit0 setter, so LowByte(value) raises it too. The raise inside New
         ''' reaches no handler, because none can be attached before the object exists.
         ''' </summary>
         Public Event Ready(ByVal value As Boolean)
@@ -272,15 +267,15 @@ Partial Public Class frm_WelletraTool
 #Region "SW"
     ''' <summary>
     ''' BitConverter follows machine byte order. On little-endian Windows, element 0 is the less
-    ''' significant byte, so value1 = &amp;H1234 gives HighByte &amp;H34 and LowByte &amp;H12.
+    ''' significant byte, so Value = &amp;H1234 gives LowByte &amp;H34 and HighByte &amp;H12.
     ''' </summary>
     Private Structure SW
-        Public Property value1 As Short
-        Public Function HighByte() As Byte
-            Return BitConverter.GetBytes(value1)(0)
-        End Function
+        Public Property Value As Short
         Public Function LowByte() As Byte
-            Return BitConverter.GetBytes(value1)(1)
+            Return BitConverter.GetBytes(Value)(0)
+        End Function
+        Public Function HighByte() As Byte
+            Return BitConverter.GetBytes(Value)(1)
         End Function
     End Structure
 #End Region
