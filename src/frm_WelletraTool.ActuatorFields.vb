@@ -1,7 +1,3 @@
-Imports System.Net.Sockets
-Imports System.Xml.Serialization
-Imports System.Data.SqlClient
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports System.Timers
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports System.IO.Ports
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
@@ -76,10 +74,10 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Private Sub Add_Offset(ByRef Ausgangswert As String)
         Dim wert As Integer = Val(Replace(Ausgangswert, ",", ".")) * 1000
-        Dim Pos1_max_Pos As Integer = Val(Replace(txt_IW_PME_Pos1.Text, ",", ".")) * 1000
+        Dim Pos1_Wert As Integer = Val(Replace(txt_IW_PME_Pos1.Text, ",", ".")) * 1000
 
         If cb_8_prog_positions.Checked = True Then
-            Ausgangswert = (wert + Pos1_max_Pos) / 1000
+            Ausgangswert = (wert + Pos1_Wert) / 1000
         End If
 
 
@@ -95,8 +93,8 @@ Partial Public Class frm_WelletraTool
         ' Each operand is rounded to Integer separately before the difference is taken. A result
         ' below Pos1 comes out in two's complement.
         Dim wert_soll As Integer = Val(Replace(Eingabewert, ",", ".")) * Faktor 'Übergebenen Wert umrechnen
-        Dim Pos1_max_Pos As Integer = Val(Replace(txt_IW_PME_Pos1.Text, ",", ".")) * Faktor 'Übergebenen Wert umrechnen
-        Dim wert As String = Hex(wert_soll - Pos1_max_Pos)
+        Dim Pos1_Wert As Integer = Val(Replace(txt_IW_PME_Pos1.Text, ",", ".")) * Faktor 'Übergebenen Wert umrechnen
+        Dim wert As String = Hex(wert_soll - Pos1_Wert)
 
         wert = Microsoft.VisualBasic.Right(wert, 8)
 
@@ -150,7 +148,7 @@ Partial Public Class frm_WelletraTool
     End Sub
 
 
-    Private Sub Button_Werkseinstellung_programmieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Werkseinstellung_programmieren.Click
+    Private Sub cbt_Werkseinstellung_programmieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Werkseinstellung_programmieren.Click
         ' Restores factory settings with a single parameter write and no confirmation prompt.
         WriteParameterW(523, 0, 0, 1)
     End Sub
@@ -259,7 +257,7 @@ Partial Public Class frm_WelletraTool
 
     End Sub
 
-    Public Sub S8_position_Click()
+    Public Sub show_8_positions()
         lbl_PME_Pos2.Visible = True
         lbl_PME_Pos4.Visible = True
         lbl_PME_Pos6.Visible = True
@@ -399,8 +397,8 @@ Partial Public Class frm_WelletraTool
     End Sub
 
     Private Sub txt_IW_PME_Pos_Ausgefahren_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_IW_PME_Pos_Ausgefahren.TextChanged
-        Dim ausgangsposition As String = ""
-        Dim mittelposition As String = ""
+        Dim msw As String = ""
+        Dim lsw As String = ""
 
         'Berechnung des Setpoints K bei aktueller Ein- und Ausfahrposition
         Dim delta_max_min As Double = Val(txt_IW_ParA_max_Pos.Text) - Val(txt_IW_ParA_min_Pos.Text)
@@ -445,20 +443,20 @@ Partial Public Class frm_WelletraTool
                 If sp_ComConnection.IsOpen = True And All_values_read > 0 Then
                     ' Str always uses a period as decimal separator and puts a leading space
                     ' before positive numbers. The value is passed with factor 100.
-                    Convert_Input_W(Str(Spannung_Pos1), 100, ausgangsposition, mittelposition)
+                    Convert_Input_W(Str(Spannung_Pos1), 100, msw, lsw)
                     ' A negative txt_IW_ParA_G_Uebersetzung swaps which of parameters 402 and 403
                     ' receives the min-end and the max-end value.
                     If (Val(txt_IW_ParA_G_Uebersetzung.Text) >= 0) Then
-                        WriteParameterW(402, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(402, 0, msw, lsw)
                     Else
-                        WriteParameterW(403, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(403, 0, msw, lsw)
                     End If
 
-                    Convert_Input_W(Str(Spannung_Pos2), 100, ausgangsposition, mittelposition)
+                    Convert_Input_W(Str(Spannung_Pos2), 100, msw, lsw)
                     If (Val(txt_IW_ParA_G_Uebersetzung.Text) >= 0) Then
-                        WriteParameterW(403, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(403, 0, msw, lsw)
                     Else
-                        WriteParameterW(402, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(402, 0, msw, lsw)
                     End If
                 End If
             End If
@@ -472,8 +470,8 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Private Sub txt_IW_PME_Pos_Eingefahren_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_IW_PME_Pos_Eingefahren.TextChanged
 
-        Dim ausgangsposition As String = ""
-        Dim mittelposition As String = ""
+        Dim msw As String = ""
+        Dim lsw As String = ""
 
         'Berechnung des Setpoints K bei aktueller Ein- und Ausfahrposition
         Dim delta_max_min As Double = Val(txt_IW_ParA_max_Pos.Text) - Val(txt_IW_ParA_min_Pos.Text)
@@ -506,18 +504,18 @@ Partial Public Class frm_WelletraTool
 
 
                 If sp_ComConnection.IsOpen = True And All_values_read > 0 Then
-                    Convert_Input_W(Str(Spannung_Pos1), 100, ausgangsposition, mittelposition)
+                    Convert_Input_W(Str(Spannung_Pos1), 100, msw, lsw)
                     If (Val(txt_IW_ParA_G_Uebersetzung.Text) >= 0) Then
-                        WriteParameterW(402, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(402, 0, msw, lsw)
                     Else
-                        WriteParameterW(403, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(403, 0, msw, lsw)
                     End If
 
-                    Convert_Input_W(Str(Spannung_Pos2), 100, ausgangsposition, mittelposition)
+                    Convert_Input_W(Str(Spannung_Pos2), 100, msw, lsw)
                     If (Val(txt_IW_ParA_G_Uebersetzung.Text) >= 0) Then
-                        WriteParameterW(403, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(403, 0, msw, lsw)
                     Else
-                        WriteParameterW(402, 0, ausgangsposition, mittelposition)
+                        WriteParameterW(402, 0, msw, lsw)
                     End If
                 End If
             End If

@@ -1,8 +1,5 @@
 Option Explicit On
 
-Imports System.IO.Ports
-Imports VB = Microsoft.VisualBasic
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 

@@ -1,12 +1,11 @@
 Option Explicit On
 
-
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
 #Region "loading"
 
-    Private Sub frmWelletraTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_WelletraTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Any runtime error jumps straight to the end of Load, so every step after the failing one
         ' is skipped without a message. A bad index below would leave the Send and Cancel buttons
@@ -176,7 +175,7 @@ ErrorHandler:
 ErrorHandler:
     End Sub
 
-    Private Sub nud_PME_Geschwindigkeit_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nud_PME_Max_Frequenz.ValueChanged
+    Private Sub nud_PME_Max_Frequenz_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nud_PME_Max_Frequenz.ValueChanged
         On Error GoTo ErrorHandler
         ' The cap applies only while WELLETRA_MAX_Frequency is positive; at zero or below, entries
         ' are not limited.

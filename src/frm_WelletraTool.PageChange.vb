@@ -1,8 +1,7 @@
-Imports System.IO.Ports
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
-    'nach Tabwechsel, Ãœbergabe der Istwerte in die Datagridview Feldern
+    'nach Tabwechsel, Übergabe der Istwerte in die Datagridview Feldern
     Private Sub tab_Main_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tab_Main.SelectedIndexChanged
 
 

@@ -7,8 +7,8 @@ Partial Public Class frm_WelletraTool
         ' skipped, the error is shown, and polling goes on while the port is open.
         On Error GoTo Lbl_Error
         Dim locvalue As Double, locpoint As Point, szselected As Drawing.Size
-        ' Counts ticks since the counter was last zero; with password_reset_value 3, the fifth
-        ' tick clears the level and the password box.
+        ' Counts ticks since the counter was last zero; the tick after it passes
+        ' password_reset_value clears the level and the password box.
         If password_reset_counter > password_reset_value Then
             password_level = 0
             password_reset_counter = 0
@@ -54,7 +54,7 @@ Partial Public Class frm_WelletraTool
             ' filled yet; they are read in the Welletra settings group later in the same tick.
             If All_values_read > 0.8 Then
                 Dim locfaktor As Double
-                Dim locmaxspeed As Object
+                Dim locmaxspeed As Double
                 ' Ratio of maximum to rated motor frequency; e.g. 100 Hz over 50 Hz gives 2. A
                 ' rated frequency of 0 yields Infinity rather than an error, while an empty box
                 ' raises one.
@@ -127,7 +127,7 @@ Partial Public Class frm_WelletraTool
                 ' percentage, the frequency ratio and the gear fraction. Example: 100 %, 50 Hz and
                 ' 4 poles give 25 rev/s; ratio 2 gives 50; Uebersetzung 10 and Untersetzung 4 give
                 ' 50 / 10 * 4 = 20. Int floors, so a negative result rounds away from zero.
-                locmaxspeed = Int(CDbl(txt_IW_PME_Poti_Einstellung.Text) / 100 * (60 * CDbl(txt_IW_ParA_M_Nennfrequenz.Text) / (CDbl(cbo_ParA_Motor_Polzahl.Text) / 2) / 60) * locfaktor / CDbl(txt_IW_ParA_G_Uebersetzung.Text) * CDbl(txt_IW_ParA_G_Untersetzung.Text) * 1) / 1
+                locmaxspeed = Int(CDbl(txt_IW_PME_Poti_Einstellung.Text) / 100 * (60 * CDbl(txt_IW_ParA_M_Nennfrequenz.Text) / (CDbl(cbo_ParA_Motor_Polzahl.Text) / 2) / 60) * locfaktor / CDbl(txt_IW_ParA_G_Uebersetzung.Text) * CDbl(txt_IW_ParA_G_Untersetzung.Text))
                 ' A negative gearing value gives a negative result; only the magnitude is shown.
                 If locmaxspeed >= 0 Then
                     txt_IW_PME_max_Speed.Text = locmaxspeed
@@ -735,17 +735,17 @@ Partial Public Class frm_WelletraTool
         If Val(txt_IW_Drehzahl.Text) <= 3 Then txt_IW_Drehzahl.Text = 0
 
         If All_values_read > 0.8 Then
-            Dim locfaktor As Double
+            Dim locspeed As Double
             ' Output speed per second: rpm over 60 through the gear fraction. Example: 1500 rpm
             ' gives 25, and with Uebersetzung 10 and Untersetzung 4 that becomes 10.
-            locfaktor = Int(CDbl(txt_IW_Drehzahl.Text) / 60 / CDbl(txt_IW_ParA_G_Uebersetzung.Text) * CDbl(txt_IW_ParA_G_Untersetzung.Text) * 1) / 1
-            If locfaktor < 0 Then locfaktor = -1 * locfaktor
+            locspeed = Int(CDbl(txt_IW_Drehzahl.Text) / 60 / CDbl(txt_IW_ParA_G_Uebersetzung.Text) * CDbl(txt_IW_ParA_G_Untersetzung.Text))
+            If locspeed < 0 Then locspeed = -1 * locspeed
             ' After Int and the sign flip the value is a whole number of at least zero, so this
             ' test only turns 1 into 0.
-            If (locfaktor <= 1 And locfaktor > 0) Or (locfaktor >= -1 And locfaktor < 0) Then
-                locfaktor = 0
+            If (locspeed <= 1 And locspeed > 0) Or (locspeed >= -1 And locspeed < 0) Then
+                locspeed = 0
             End If
-            txt_IW_Geschwindigkeit.Text = locfaktor
+            txt_IW_Geschwindigkeit.Text = locspeed
         End If
         ReadParameterDW(719, 0, 10, txt_IW_Motorstrom.Text)
         ReadParameterDW(720, 0, 10, txt_IW_Motorstrom_DM.Text)

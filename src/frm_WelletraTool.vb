@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
