@@ -3,10 +3,7 @@ Partial Public Class frm_WelletraTool
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This part of frm_WelletraTool declares the form's controls and private state. Each
-    ''' WithEvents field lets Handles clauses bind to that object's events, and reassigning the
-    ''' field moves those handlers to the new object. Components added to this container are
-    ''' disposed when the container is disposed.
+    ''' This part of frm_WelletraTool declares the form's controls and private state.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
     Friend WithEvents nud_PME_Parameter_Subadresse_BP As NumericUpDown
@@ -116,10 +113,6 @@ Partial Public Class frm_WelletraTool
     Friend WithEvents cb_option_Digital_Output_Brake As CheckBox
     Friend WithEvents lb_Brake As Label
 
-    ''' <summary>
-    ''' This is typed as the base Array class, so its elements come back as Object and need a cast
-    ''' or late binding before use. It is Nothing until assigned.
-    ''' </summary>
     Private myPort As Array
     Private Save_txt_IW_Para_min_pos As Integer
     Private Out_Of_Pos_Low As Integer
@@ -140,16 +133,7 @@ Partial Public Class frm_WelletraTool
     Private error_time_out As Integer
     Private error_time_out_ack As Boolean
     Private counter As Integer
-    ''' <summary>
-    ''' Code running on this thread must not touch the form's controls directly; it has to go
-    ''' through Invoke or BeginInvoke. A Thread object runs only once: after it ends, Start throws
-    ''' ThreadStateException, so each run needs a new Thread.
-    ''' </summary>
     Private Thread_Reset_Encoder As System.Threading.Thread
-    ''' <summary>
-    ''' The spaces before and after the text belong to the constant, and any string built from it
-    ''' carries them.
-    ''' </summary>
     Private Const strConstVersion As String = "      TordaRio®  - Tool   ---   Version: 3.12 "
     ''' <summary>
     ''' Windows broadcasts this message to top-level windows when hardware is plugged in or removed,
@@ -171,14 +155,7 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Private Const DBT_DEVTYP_VOLUME As Integer = &H2
 
-    ''' <summary>
-    ''' This is a Public instance field, so every instance of this form has its own copy. Other code
-    ''' reaches it only through a reference to that form instance.
-    ''' </summary>
     Public LeseFehler As Integer ' muss global sein
-    ''' <summary>
-    ''' Dim at class level declares a Private field, visible only inside this class.
-    ''' </summary>
     Dim SetPoint1 As SW
 
 
