@@ -192,7 +192,7 @@ Partial Public Class frm_WelletraTool
         ' error is raised and On Error jumps to the label. The colour then keeps its previous
         ' state instead of being updated. Conversion follows the current culture's decimal
         ' separator.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         ' This runs only when the entry changes. A new read-back value in the text box does not
         ' recolour the entry until the entry's value changes again.
         If nud_ParA_min_Pos.Value <> txt_IW_ParA_min_Pos.Text Then
@@ -201,31 +201,31 @@ Partial Public Class frm_WelletraTool
             nud_ParA_min_Pos.BackColor = Color.White
         End If
 ' The error path ends here without touching BackColor.
-[nothing]:
+Error_Trap:
     End Sub
     '***********************************************************************************
     Private Sub nud_off_abs_min_Pos_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_off_abs_min_pos.ValueChanged
         ' Same rule as the minimum position: yellow when the entry differs from
         ' txt_IW_ParA_min_Pos_Offset, white when equal, unchanged if the text cannot be converted.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_off_abs_min_pos.Value <> txt_IW_ParA_min_Pos_Offset.Text Then
             nud_off_abs_min_pos.BackColor = Color.Yellow
         Else
             nud_off_abs_min_pos.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '***********************************************************************************'******************************************************************
     Private Sub nud_ParA_max_Pos_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_max_Pos.ValueChanged
         ' Yellow when the entry differs from txt_IW_ParA_max_Pos, white when equal, unchanged if
         ' the text cannot be converted.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_max_Pos.Value <> txt_IW_ParA_max_Pos.Text Then
             nud_ParA_max_Pos.BackColor = Color.Yellow
         Else
             nud_ParA_max_Pos.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
 
     ''' <summary>
@@ -233,110 +233,110 @@ Partial Public Class frm_WelletraTool
     ''' if the text cannot be converted.
     ''' </summary>
     Private Sub nud_off_abs_max_Pos_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_off_abs_max_pos.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_off_abs_max_pos.Value <> txt_IW_ParA_max_Pos_Offset.Text Then
             nud_off_abs_max_pos.BackColor = Color.Yellow
         Else
             nud_off_abs_max_pos.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************'******************************************************************
     Private Sub nud_ParA_min_Frequenz_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_min_Frequenz.ValueChanged
         ' Each handler below pairs one entry with its own read-back text box. Pointing a handler
         ' at another parameter's text box would colour the entry against the wrong value without
         ' any error.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_min_Frequenz.Value <> txt_IW_ParA_min_Frequenz.Text Then
             nud_ParA_min_Frequenz.BackColor = Color.Yellow
         Else
             nud_ParA_min_Frequenz.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_max_Frequenz_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_max_Frequenz.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_max_Frequenz.Value <> txt_IW_ParA_max_Frequenz.Text Then
             nud_ParA_max_Frequenz.BackColor = Color.Yellow
         Else
             nud_ParA_max_Frequenz.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_Drehmoment_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Drehmoment.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_Drehmoment.Value <> txt_IW_ParA_Drehmoment.Text Then
             nud_ParA_Drehmoment.BackColor = Color.Yellow
         Else
             nud_ParA_Drehmoment.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Nennfrequenz_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Nennfrequenz.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Nennfrequenz.Value <> txt_IW_ParA_M_Nennfrequenz.Text Then
             nud_ParA_M_Nennfrequenz.BackColor = Color.Yellow
         Else
             nud_ParA_M_Nennfrequenz.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Nenndrehzahl_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Nenndrehzahl.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Nenndrehzahl.Value <> txt_IW_ParA_M_Nenndrehzahl.Text Then
             nud_ParA_M_Nenndrehzahl.BackColor = Color.Yellow
         Else
             nud_ParA_M_Nenndrehzahl.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Nennstrom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Nennstrom.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Nennstrom.Value <> txt_IW_ParA_M_Nennstrom.Text Then
             nud_ParA_M_Nennstrom.BackColor = Color.Yellow
         Else
             nud_ParA_M_Nennstrom.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Nennspannung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Nennspannung.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Nennspannung.Value <> txt_IW_ParA_M_Nennspannung.Text Then
             nud_ParA_M_Nennspannung.BackColor = Color.Yellow
         Else
             nud_ParA_M_Nennspannung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Nennleistung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Nennleistung.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Nennleistung.Value <> txt_IW_ParA_M_Nennleistung.Text Then
             nud_ParA_M_Nennleistung.BackColor = Color.Yellow
         Else
             nud_ParA_M_Nennleistung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_cos_phi_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_cos_phi.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_cos_phi.Value <> txt_IW_ParA_M_cos_phi.Text Then
             nud_ParA_M_cos_phi.BackColor = Color.Yellow
         Else
             nud_ParA_M_cos_phi.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub cbo_ParA_M_Motorschaltung_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_M_Motorschaltung.SelectedIndexChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         ' SelectedValue is an Object, so this comparison is resolved at run time. The type of the
         ' bound value decides whether the compare is numeric or textual. A failed conversion jumps
         ' to the label and leaves the colour as it was.
@@ -345,73 +345,73 @@ Partial Public Class frm_WelletraTool
         Else
             cbo_ParA_M_Motorschaltung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_M_Stator_Widerstand_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_M_Stator_Widerstand.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_M_Stator_Widerstand.Value <> txt_IW_ParA_M_Stator_Widerstand.Text Then
             nud_ParA_M_Stator_Widerstand.BackColor = Color.Yellow
         Else
             nud_ParA_M_Stator_Widerstand.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_G_Uebersetzung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_G_Uebersetzung.ValueChanged
         ' Yellow when the ratio entry differs from txt_IW_ParA_G_Uebersetzung, white when equal.
-        On Error GoTo [nothing]
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
+        On Error GoTo Error_Trap
         If nud_ParA_G_Uebersetzung.Value <> txt_IW_ParA_G_Uebersetzung.Text Then
             nud_ParA_G_Uebersetzung.BackColor = Color.Yellow
         Else
             nud_ParA_G_Uebersetzung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
 
     ''' <summary>
     ''' Yellow when the entry differs from txt_IW_ParA_G_Untersetzung, white when equal.
     ''' </summary>
     Private Sub nud_ParA_G_Untersetzung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_G_Untersetzung.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_G_Untersetzung.Value <> txt_IW_ParA_G_Untersetzung.Text Then
             nud_ParA_G_Untersetzung.BackColor = Color.Yellow
         Else
             nud_ParA_G_Untersetzung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
 
     ''' <summary>
     ''' Yellow when the entry differs from txt_IW_ParA_Geber_Motor_Uebersetzung, white when equal.
     ''' </summary>
     Private Sub nud_ParA_Geber_Motor_Uebersetzung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Geber_Motor_Uebersetzung.ValueChanged
-        On Error GoTo [nothing]
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
+        On Error GoTo Error_Trap
         If nud_ParA_Geber_Motor_Uebersetzung.Value <> txt_IW_ParA_Geber_Motor_Uebersetzung.Text Then
             nud_ParA_Geber_Motor_Uebersetzung.BackColor = Color.Yellow
         Else
             nud_ParA_Geber_Motor_Uebersetzung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
 
     ''' <summary>
     ''' Yellow when the entry differs from txt_IW_ParA_Geber_Motor_Untersetzung, white when equal.
     ''' </summary>
     Private Sub nud_ParA_Geber_Motor_Untersetzung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Geber_Motor_Untersetzung.ValueChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_Geber_Motor_Untersetzung.Value <> txt_IW_ParA_Geber_Motor_Untersetzung.Text Then
             nud_ParA_Geber_Motor_Untersetzung.BackColor = Color.Yellow
         Else
             nud_ParA_Geber_Motor_Untersetzung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub cbo_ParA_Rotation_A_B_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_Rotation_A_B.SelectedIndexChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         ' Same as the other combo boxes: a run-time comparison against txt_IW_ParA_Rotation_A_B,
         ' with the colour left unchanged on a conversion error.
         If cbo_ParA_Rotation_A_B.SelectedValue <> txt_IW_ParA_Rotation_A_B.Text Then
@@ -419,11 +419,11 @@ Partial Public Class frm_WelletraTool
         Else
             cbo_ParA_Rotation_A_B.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub cbo_ParA_Motor_Parameteridentifikation_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ParA_Motor_Parameteridentifikation.SelectedIndexChanged
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         ' Same as the other combo boxes: a run-time comparison against
         ' txt_IW_ParA_Motor_Parameteridentifikation, with the colour left unchanged on a
         ' conversion error.
@@ -432,54 +432,54 @@ Partial Public Class frm_WelletraTool
         Else
             cbo_ParA_Motor_Parameteridentifikation.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_SpeicherMode_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_SpeicherMode.ValueChanged
         ' Yellow when the entry differs from txt_IW_ParA_SpeicherMode, white when equal. An empty
         ' read-back leaves the colour unchanged.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_SpeicherMode.Value <> txt_IW_ParA_SpeicherMode.Text Then
             nud_ParA_SpeicherMode.BackColor = Color.Yellow
         Else
             nud_ParA_SpeicherMode.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_Bremsenwiderstand_Chopper_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Bremsenwiderstand_Chopper.ValueChanged
         ' Yellow when the entry differs from txt_IW_ParA_Bremsenwiderstand_Chopper, white when
         ' equal.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_Bremsenwiderstand_Chopper.Value <> txt_IW_ParA_Bremsenwiderstand_Chopper.Text Then
             nud_ParA_Bremsenwiderstand_Chopper.BackColor = Color.Yellow
         Else
             nud_ParA_Bremsenwiderstand_Chopper.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_Bremsenwiderstand_Wert_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Bremsenwiderstand_Wert.ValueChanged
         ' Yellow when the entry differs from txt_IW_ParA_Bremsenwiderstand_Wert, white when equal.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_Bremsenwiderstand_Wert.Value <> txt_IW_ParA_Bremsenwiderstand_Wert.Text Then
             nud_ParA_Bremsenwiderstand_Wert.BackColor = Color.Yellow
         Else
             nud_ParA_Bremsenwiderstand_Wert.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
     '************************************************************************************
     Private Sub nud_ParA_Bremsenwiderstand_Leistung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_ParA_Bremsenwiderstand_Leistung.ValueChanged
         ' Yellow when the entry differs from txt_IW_ParA_Bremsenwiderstand_Leistung, white when
         ' equal.
-        On Error GoTo [nothing]
+        On Error GoTo Error_Trap
         If nud_ParA_Bremsenwiderstand_Leistung.Value <> txt_IW_ParA_Bremsenwiderstand_Leistung.Text Then
             nud_ParA_Bremsenwiderstand_Leistung.BackColor = Color.Yellow
         Else
             nud_ParA_Bremsenwiderstand_Leistung.BackColor = Color.White
         End If
-[nothing]:
+Error_Trap:
     End Sub
 
 End Class

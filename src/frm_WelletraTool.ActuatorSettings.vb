@@ -8,8 +8,8 @@ Partial Public Class frm_WelletraTool
 
         Dim Wert_1W As String = ""
         Dim Wert_2W As String = ""
-        Dim Wert_1DW As String = ""
-        Dim Wert_2DW As String = ""
+        Dim Wert_3W As String = ""
+        Dim Wert_4W As String = ""
 
         If Type_of_FC = 5 Then
             Convert_Input_W("32", 1, Wert_1W, Wert_2W) : WriteParameterW(515, 0, Wert_1W, Wert_2W)    'Speicher Mode =3 ->auch nach Reset bleiben die Parameter erhalten
@@ -21,42 +21,42 @@ Partial Public Class frm_WelletraTool
             ' and setting it again makes the event fire twice and leaves the box checked.
             cb_FC_205E.Checked = False
             cb_FC_205E.Checked = True
-            Convert_Input_DW(2, 1, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(613, 25, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW) 'Option Code
+            Convert_Input_DW(2, 1, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(613, 25, Wert_1W, Wert_2W, Wert_3W, Wert_4W) 'Option Code
         End If
         If cb_FC_535E.Checked = True Then
             cb_FC_535E.Checked = False
             cb_FC_535E.Checked = True
             ' Uses the same parameter as the 205E block. If both boxes are checked, this write
             ' comes last and its value 5 is what remains.
-            Convert_Input_DW(5, 1, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(613, 25, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW) 'Option Code
+            Convert_Input_DW(5, 1, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(613, 25, Wert_1W, Wert_2W, Wert_3W, Wert_4W) 'Option Code
         End If
 
         ' With implicit conversion, the read-back text is converted to Double for this comparison,
         ' so only changed fields are sent. Text that is not numeric raises an error and stops the
         ' whole send.
         If System.Convert.ToDouble(nud_ParA_min_Pos.Value) <> txt_IW_ParA_min_Pos.Text Then
-            Convert_Input_DW(nud_ParA_min_Pos.Text, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(616, 0, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+            Convert_Input_DW(nud_ParA_min_Pos.Text, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(616, 0, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
             ' Only fields that were actually written get their colour reset. Unchanged fields keep
             ' whatever colour they had.
             nud_ParA_min_Pos.BackColor = Color.White
         End If
 
         If System.Convert.ToDouble(nud_off_abs_min_pos.Value) <> txt_IW_ParA_min_Pos_Offset.Text Then
-            Convert_Input_DW(nud_off_abs_min_pos.Text, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(613, 55, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+            Convert_Input_DW(nud_off_abs_min_pos.Text, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(613, 55, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
             nud_off_abs_min_pos.BackColor = Color.White
         End If
         If System.Convert.ToDouble(nud_ParA_max_Pos.Value) <> txt_IW_ParA_max_Pos.Text Then
-            Convert_Input_DW(nud_ParA_max_Pos.Value, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(615, 0, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+            Convert_Input_DW(nud_ParA_max_Pos.Value, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(615, 0, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
             nud_ParA_max_Pos.BackColor = Color.White
         End If
         If System.Convert.ToDouble(nud_off_abs_max_pos.Value) <> txt_IW_ParA_max_Pos_Offset.Text Then
-            Convert_Input_DW(nud_off_abs_max_pos.Text, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-            WriteParameterDW(613, 56, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+            Convert_Input_DW(nud_off_abs_max_pos.Text, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+            WriteParameterDW(613, 56, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
             nud_off_abs_max_pos.BackColor = Color.White
         End If
         If System.Convert.ToDouble(nud_ParA_min_Frequenz.Value) <> txt_IW_ParA_min_Frequenz.Text Then
@@ -79,14 +79,14 @@ Partial Public Class frm_WelletraTool
         Convert_Input_W(nud_ParA_max_Frequenz.Text, 10, Wert_1W, Wert_2W)
         WriteParameterW(105, 0, Wert_1W, Wert_2W)
         WELLETRA_MAX_Frequency = nud_ParA_max_Frequenz.Value
-        Convert_Input_DW(nud_ParA_max_Frequenz.Text, 10000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-        WriteParameterDW(613, 23, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+        Convert_Input_DW(nud_ParA_max_Frequenz.Text, 10000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+        WriteParameterDW(613, 23, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
         nud_ParA_max_Frequenz.BackColor = Color.White
         Convert_Input_W(nud_ParA_Drehmoment.Text, 1, Wert_1W, Wert_2W)
         WriteParameterW(112, 0, Wert_1W, Wert_2W)
         WELLETRA_MAX_Torque = nud_ParA_Drehmoment.Value
-        Convert_Input_DW(nud_ParA_Drehmoment.Text, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-        WriteParameterDW(613, 24, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
+        Convert_Input_DW(nud_ParA_Drehmoment.Text, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+        WriteParameterDW(613, 24, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
         nud_ParA_Drehmoment.BackColor = Color.White
         If System.Convert.ToDouble(nud_ParA_M_Nennfrequenz.Value) <> txt_IW_ParA_M_Nennfrequenz.Text Then
             Convert_Input_W(nud_ParA_M_Nennfrequenz.Text, 10, Wert_1W, Wert_2W)
@@ -193,10 +193,10 @@ Partial Public Class frm_WelletraTool
         ' The two option-code writes send option_value and option_value_1 as they stand once this
         ' call returns.
         calculate_option_to_Value()
-        Convert_Input_DW(option_value, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-        WriteParameterDW(613, 54, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW) 'Option Code
-        Convert_Input_DW(option_value_1, 1000, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW)
-        WriteParameterDW(613, 21, Wert_1W, Wert_2W, Wert_1DW, Wert_2DW) 'Option Code
+        Convert_Input_DW(option_value, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+        WriteParameterDW(613, 54, Wert_1W, Wert_2W, Wert_3W, Wert_4W) 'Option Code
+        Convert_Input_DW(option_value_1, 1000, Wert_1W, Wert_2W, Wert_3W, Wert_4W)
+        WriteParameterDW(613, 21, Wert_1W, Wert_2W, Wert_3W, Wert_4W) 'Option Code
 
         ' Option checkboxes are re-triggered only after all parameter writes. An error before this
         ' line skips it.

@@ -236,71 +236,71 @@ Error_Trap:
         ' their marking, and parameters 600 and 560 may go unwritten.
         On Error GoTo Error_Trap
 
-        Dim sw1 As String
-        Dim sw2 As String
-        sw1 = ""
-        sw2 = ""
+        Dim msw As String
+        Dim lsw As String
+        msw = ""
+        lsw = ""
 
 
         ' Type 2 packs the three setpoints into parameter 546 at indices 0, 4 and 8. Type 5 uses
         ' parameters 546, 547 and 548 at index 0. Both also copy them to 613 at 26, 27 and 28.
         If Type_of_FC = 2 Or Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_1.SelectedIndex, 1, sw1, sw2) : WriteParameterW(546, 0, sw1, sw2) : cb_BusSetPoint_1.BackColor = Color.White
-            ' This writes the same sw1 and sw2 as the line above to parameter 613, so it belongs
+            Convert_Input_W(cb_BusSetPoint_1.SelectedIndex, 1, msw, lsw) : WriteParameterW(546, 0, msw, lsw) : cb_BusSetPoint_1.BackColor = Color.White
+            ' This writes the same msw and lsw as the line above to parameter 613, so it belongs
             ' directly after that conversion. The same holds for the mirrors at 27, 28 and 52.
-            WriteParameterW(613, 26, sw1, sw2)
+            WriteParameterW(613, 26, msw, lsw)
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, sw1, sw2) : WriteParameterW(546, 4, sw1, sw2) : cb_BusSetPoint_2.BackColor = Color.White
-            WriteParameterW(613, 27, sw1, sw2)
+            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, msw, lsw) : WriteParameterW(546, 4, msw, lsw) : cb_BusSetPoint_2.BackColor = Color.White
+            WriteParameterW(613, 27, msw, lsw)
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, sw1, sw2) : WriteParameterW(547, 0, sw1, sw2) : cb_BusSetPoint_2.BackColor = Color.White
-            WriteParameterW(613, 27, sw1, sw2)
+            Convert_Input_W(cb_BusSetPoint_2.SelectedIndex, 1, msw, lsw) : WriteParameterW(547, 0, msw, lsw) : cb_BusSetPoint_2.BackColor = Color.White
+            WriteParameterW(613, 27, msw, lsw)
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, sw1, sw2) : WriteParameterW(546, 8, sw1, sw2) : cb_BusSetPoint_3.BackColor = Color.White
-            WriteParameterW(613, 28, sw1, sw2)
+            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, msw, lsw) : WriteParameterW(546, 8, msw, lsw) : cb_BusSetPoint_3.BackColor = Color.White
+            WriteParameterW(613, 28, msw, lsw)
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, sw1, sw2) : WriteParameterW(548, 0, sw1, sw2) : cb_BusSetPoint_3.BackColor = Color.White
-            WriteParameterW(613, 28, sw1, sw2)
+            Convert_Input_W(cb_BusSetPoint_3.SelectedIndex, 1, msw, lsw) : WriteParameterW(548, 0, msw, lsw) : cb_BusSetPoint_3.BackColor = Color.White
+            WriteParameterW(613, 28, msw, lsw)
         End If
 
 
         ' Actual values follow the same layout: 543 at indices 0, 4 and 8 for type 2, and 543 to
         ' 545 for type 5. They get no 613 copy.
         If Type_of_FC = 2 Or Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value1.SelectedIndex, 1, sw1, sw2) : WriteParameterW(543, 0, sw1, sw2) : cb_Actual_Bus_Value1.BackColor = Color.White
+            Convert_Input_W(cb_Actual_Bus_Value1.SelectedIndex, 1, msw, lsw) : WriteParameterW(543, 0, msw, lsw) : cb_Actual_Bus_Value1.BackColor = Color.White
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, sw1, sw2) : WriteParameterW(543, 4, sw1, sw2) : cb_Actual_Bus_Value2.BackColor = Color.White
+            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, msw, lsw) : WriteParameterW(543, 4, msw, lsw) : cb_Actual_Bus_Value2.BackColor = Color.White
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, sw1, sw2) : WriteParameterW(544, 0, sw1, sw2) : cb_Actual_Bus_Value2.BackColor = Color.White
+            Convert_Input_W(cb_Actual_Bus_Value2.SelectedIndex, 1, msw, lsw) : WriteParameterW(544, 0, msw, lsw) : cb_Actual_Bus_Value2.BackColor = Color.White
         End If
 
         If Type_of_FC = 2 Then
-            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, sw1, sw2) : WriteParameterW(543, 8, sw1, sw2) : cb_Actual_Bus_Value3.BackColor = Color.White
+            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, msw, lsw) : WriteParameterW(543, 8, msw, lsw) : cb_Actual_Bus_Value3.BackColor = Color.White
         End If
 
         If Type_of_FC = 5 Then
-            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, sw1, sw2) : WriteParameterW(545, 0, sw1, sw2) : cb_Actual_Bus_Value3.BackColor = Color.White
+            Convert_Input_W(cb_Actual_Bus_Value3.SelectedIndex, 1, msw, lsw) : WriteParameterW(545, 0, msw, lsw) : cb_Actual_Bus_Value3.BackColor = Color.White
         End If
 
 
         ' Written for every type, into parameter 481 at indices 8 and 9.
-        Convert_Input_W(cb_Function_Statusword_Bit10.SelectedIndex, 1, sw1, sw2) : WriteParameterW(481, 8, sw1, sw2) : cb_Function_Statusword_Bit10.BackColor = Color.White
-        Convert_Input_W(cb_Function_Statusword_Bit13.SelectedIndex, 1, sw1, sw2) : WriteParameterW(481, 9, sw1, sw2) : cb_Function_Statusword_Bit13.BackColor = Color.White
+        Convert_Input_W(cb_Function_Statusword_Bit10.SelectedIndex, 1, msw, lsw) : WriteParameterW(481, 8, msw, lsw) : cb_Function_Statusword_Bit10.BackColor = Color.White
+        Convert_Input_W(cb_Function_Statusword_Bit13.SelectedIndex, 1, msw, lsw) : WriteParameterW(481, 9, msw, lsw) : cb_Function_Statusword_Bit13.BackColor = Color.White
 
-        Convert_Input_W(cb_Source_Controlword.SelectedIndex, 1, sw1, sw2) : WriteParameterW(509, 0, sw1, sw2) : cb_Source_Controlword.BackColor = Color.White
-        WriteParameterW(613, 52, sw1, sw2)
+        Convert_Input_W(cb_Source_Controlword.SelectedIndex, 1, msw, lsw) : WriteParameterW(509, 0, msw, lsw) : cb_Source_Controlword.BackColor = Color.White
+        WriteParameterW(613, 52, msw, lsw)
 
         ' If this read changes cb_IW_Source_Controlword.SelectedIndex, that combo's handler runs
         ' at once, writes parameter 610 and re-reads parameter 746, all before parameter 600 is
@@ -317,7 +317,7 @@ Error_Trap:
 
 
         ' The control's text is converted here, not its Value.
-        Convert_Input_W(nud_ParA_SpeicherMode_BP.Text, 1, sw1, sw2) : WriteParameterW(560, 0, sw1, sw2) : nud_ParA_SpeicherMode_BP.BackColor = Color.White
+        Convert_Input_W(nud_ParA_SpeicherMode_BP.Text, 1, msw, lsw) : WriteParameterW(560, 0, msw, lsw) : nud_ParA_SpeicherMode_BP.BackColor = Color.White
 
 
 Error_Trap:

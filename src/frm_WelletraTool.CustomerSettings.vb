@@ -263,7 +263,7 @@ Fehler_Behandlung:
 Fehler_Behandlung:
     End Sub
 
-    Private Sub nud_PME_HystereseDigitalOutputChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_HystereseDigitalOutput.ValueChanged
+    Private Sub nud_PME_HystereseDigitalOutput_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_HystereseDigitalOutput.ValueChanged
         On Error GoTo Fehler_Behandlung
 
         If nud_PME_HystereseDigitalOutput.Value <> txt_IW_PME_HystereseDigitalOutput.Text Then
@@ -275,7 +275,7 @@ Fehler_Behandlung:
 Fehler_Behandlung:
     End Sub
 
-    Private Sub nud_PME_BremseneinfallzeitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_Bremseneinfallzeit.ValueChanged
+    Private Sub nud_PME_Bremseneinfallzeit_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_Bremseneinfallzeit.ValueChanged
         On Error GoTo Fehler_Behandlung
 
         If nud_PME_Bremseneinfallzeit.Value <> txt_IW_PME_Bremseneinfallzeit.Text Then
@@ -287,7 +287,7 @@ Fehler_Behandlung:
 Fehler_Behandlung:
     End Sub
 
-    Private Sub nud_PME_BremsenlueftzeitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_Bremsenlueftzeit.ValueChanged
+    Private Sub nud_PME_Bremsenlueftzeit_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_Bremsenlueftzeit.ValueChanged
         On Error GoTo Fehler_Behandlung
 
         If nud_PME_Bremsenlueftzeit.Value <> txt_IW_PME_Bremsenlueftzeit.Text Then
