@@ -530,7 +530,7 @@ Partial Class frm_WelletraTool
         Me.Panel1.BackColor = System.Drawing.Color.LightGray
         Me.Panel1.Controls.Add(Me.Nud_Jog_Position)
         Me.Panel1.Controls.Add(Me.CB_Bigger_Range)
-        Me.Panel1.Controls.Add(Me.Label70)
+        Me.Panel1.Controls.Add(Me.lbl_Position_Range)
         Me.Panel1.Controls.Add(Me.Label41)
         Me.Panel1.Controls.Add(Me.Label40)
         Me.Panel1.Controls.Add(Me.Label39)
@@ -555,9 +555,9 @@ Partial Class frm_WelletraTool
         resources.ApplyResources(Me.CB_Bigger_Range, "CB_Bigger_Range")
         Me.CB_Bigger_Range.Name = "CB_Bigger_Range"
         Me.CB_Bigger_Range.UseVisualStyleBackColor = True
-        resources.ApplyResources(Me.Label70, "Label70")
-        Me.Label70.ForeColor = System.Drawing.Color.Red
-        Me.Label70.Name = "Label70"
+        resources.ApplyResources(Me.lbl_Position_Range, "lbl_Position_Range")
+        Me.lbl_Position_Range.ForeColor = System.Drawing.Color.Red
+        Me.lbl_Position_Range.Name = "lbl_Position_Range"
         resources.ApplyResources(Me.Label41, "Label41")
         Me.Label41.Name = "Label41"
         resources.ApplyResources(Me.Label40, "Label40")

@@ -768,10 +768,10 @@ Partial Class frm_WelletraTool
         resources.ApplyResources(Me.cb_Function_Statusword_Bit10, "cb_Function_Statusword_Bit10")
         Me.cb_Function_Statusword_Bit10.Name = "cb_Function_Statusword_Bit10"
         '
-        'Label78
+        'lbl_Bus_BaudRate
         '
-        resources.ApplyResources(Me.Label78, "Label78")
-        Me.Label78.Name = "Label78"
+        resources.ApplyResources(Me.lbl_Bus_BaudRate, "lbl_Bus_BaudRate")
+        Me.lbl_Bus_BaudRate.Name = "lbl_Bus_BaudRate"
         '
         'cb_IW_Bus_BaudRate
         '
@@ -789,10 +789,10 @@ Partial Class frm_WelletraTool
         resources.ApplyResources(Me.cb_Bus_BaudRate, "cb_Bus_BaudRate")
         Me.cb_Bus_BaudRate.Name = "cb_Bus_BaudRate"
         '
-        'Label77
+        'lbl_BusAdress
         '
-        resources.ApplyResources(Me.Label77, "Label77")
-        Me.Label77.Name = "Label77"
+        resources.ApplyResources(Me.lbl_BusAdress, "lbl_BusAdress")
+        Me.lbl_BusAdress.Name = "lbl_BusAdress"
         '
         'cb_IW_Bus_Adress
         '

@@ -12,7 +12,7 @@ Partial Class frm_WelletraTool
     Friend WithEvents Label64 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents Label68 As System.Windows.Forms.Label
-    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Position_Range As System.Windows.Forms.Label
     Friend WithEvents CB_Bigger_Range As System.Windows.Forms.CheckBox
     Friend WithEvents Label71 As System.Windows.Forms.Label
     Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
@@ -36,10 +36,10 @@ Partial Class frm_WelletraTool
     Friend WithEvents Label74 As System.Windows.Forms.Label
     Friend WithEvents cb_IW_Bus_Setpoint2 As System.Windows.Forms.ComboBox
     Friend WithEvents cb_BusSetPoint_2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents lbl_BusAdress As System.Windows.Forms.Label
     Friend WithEvents cb_IW_Bus_Adress As System.Windows.Forms.ComboBox
     Friend WithEvents cb_BusAdress As System.Windows.Forms.ComboBox
-    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Bus_BaudRate As System.Windows.Forms.Label
     Friend WithEvents cb_IW_Bus_BaudRate As System.Windows.Forms.ComboBox
     Friend WithEvents cb_Bus_BaudRate As System.Windows.Forms.ComboBox
     Friend WithEvents Label80 As System.Windows.Forms.Label

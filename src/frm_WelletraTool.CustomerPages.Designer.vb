@@ -13,12 +13,12 @@ Partial Class frm_WelletraTool
         Me.nud_PME_Rueckmeldung_VorPosEingefahren.Minimum = New Decimal(New Integer() {50000, 0, 0, -2147483648})
         Me.nud_PME_Rueckmeldung_VorPosEingefahren.Name = "nud_PME_Rueckmeldung_VorPosEingefahren"
         Me.nud_PME_Rueckmeldung_VorPosEingefahren.Value = New Decimal(New Integer() {15, 0, 0, 0})
-        resources.ApplyResources(Me.Label2, "Label2")
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Name = "Label2"
-        resources.ApplyResources(Me.Label3, "Label3")
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Name = "Label3"
+        resources.ApplyResources(Me.lbl_PME_Rueckmeldung_VorPosEingefahren, "lbl_PME_Rueckmeldung_VorPosEingefahren")
+        Me.lbl_PME_Rueckmeldung_VorPosEingefahren.BackColor = System.Drawing.Color.Transparent
+        Me.lbl_PME_Rueckmeldung_VorPosEingefahren.Name = "lbl_PME_Rueckmeldung_VorPosEingefahren"
+        resources.ApplyResources(Me.lbl_PME_Rueckmeldung_VorPosAusgefahren, "lbl_PME_Rueckmeldung_VorPosAusgefahren")
+        Me.lbl_PME_Rueckmeldung_VorPosAusgefahren.BackColor = System.Drawing.Color.Transparent
+        Me.lbl_PME_Rueckmeldung_VorPosAusgefahren.Name = "lbl_PME_Rueckmeldung_VorPosAusgefahren"
         resources.ApplyResources(Me.lbl_PME_Poti_Einstellung2, "lbl_PME_Poti_Einstellung2")
         Me.lbl_PME_Poti_Einstellung2.BackColor = System.Drawing.Color.Transparent
         Me.lbl_PME_Poti_Einstellung2.Name = "lbl_PME_Poti_Einstellung2"
@@ -539,10 +539,10 @@ Partial Class frm_WelletraTool
         Me.pg_BusParameter.Controls.Add(Me.Label79)
         Me.pg_BusParameter.Controls.Add(Me.cb_IW_Function_Statusword_Bit10)
         Me.pg_BusParameter.Controls.Add(Me.cb_Function_Statusword_Bit10)
-        Me.pg_BusParameter.Controls.Add(Me.Label78)
+        Me.pg_BusParameter.Controls.Add(Me.lbl_Bus_BaudRate)
         Me.pg_BusParameter.Controls.Add(Me.cb_IW_Bus_BaudRate)
         Me.pg_BusParameter.Controls.Add(Me.cb_Bus_BaudRate)
-        Me.pg_BusParameter.Controls.Add(Me.Label77)
+        Me.pg_BusParameter.Controls.Add(Me.lbl_BusAdress)
         Me.pg_BusParameter.Controls.Add(Me.cb_IW_Bus_Adress)
         Me.pg_BusParameter.Controls.Add(Me.cb_BusAdress)
         Me.pg_BusParameter.Controls.Add(Me.Label75)

@@ -41,8 +41,8 @@ Partial Class frm_WelletraTool
     Friend WithEvents lbl_PME_Pos4 As System.Windows.Forms.Label
     Friend WithEvents nud_PME_Rueckmeldung_VorPosAusgefahren As System.Windows.Forms.NumericUpDown
     Friend WithEvents nud_PME_Rueckmeldung_VorPosEingefahren As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_PME_Rueckmeldung_VorPosEingefahren As System.Windows.Forms.Label
+    Friend WithEvents lbl_PME_Rueckmeldung_VorPosAusgefahren As System.Windows.Forms.Label
     Friend WithEvents lbl_PME_Poti_Einstellung2 As System.Windows.Forms.Label
     Friend WithEvents cbt_CustSett_Cancel As System.Windows.Forms.Button
     Friend WithEvents cbt_CustSett_Send As System.Windows.Forms.Button

@@ -138,14 +138,13 @@ Partial Public Class frm_WelletraTool
     End Sub
 
     ''' <summary>
-    ''' The two switch points before the end positions drive the additional outputs; Label2 and
-    ''' Label3 name their rows.
+    ''' The two switch points before the end positions drive the additional outputs.
     ''' </summary>
     Private Sub Option_2_additional_digital_outputs()
-        Label2.Visible = cb_option_2_DO.Checked
+        lbl_PME_Rueckmeldung_VorPosEingefahren.Visible = cb_option_2_DO.Checked
         txt_IW_PME_Rueckmeldung_Vor_PosEingefahren.Visible = cb_option_2_DO.Checked
         nud_PME_Rueckmeldung_VorPosEingefahren.Visible = cb_option_2_DO.Checked
-        Label3.Visible = cb_option_2_DO.Checked
+        lbl_PME_Rueckmeldung_VorPosAusgefahren.Visible = cb_option_2_DO.Checked
         txt_IW_PME_Rueckmeldung_Vor_PosAusgefahren.Visible = cb_option_2_DO.Checked
         nud_PME_Rueckmeldung_VorPosAusgefahren.Visible = cb_option_2_DO.Checked
         LB_Function_Digital_Output.Visible = cb_option_2_DO.Checked

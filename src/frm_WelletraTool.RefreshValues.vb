@@ -198,8 +198,8 @@ Partial Public Class frm_WelletraTool
         ' tick.
         If txt_IW_Stoerung_aktuell.Text <> "147" And txt_IW_Stoerung_aktuell.Text <> "148" Then
             If Out_Of_Pos_High = 0 And Out_Of_Pos_Low = 0 Then
-                Label70.Text = "Position In Range"
-                Label70.Visible = False
+                lbl_Position_Range.Text = "Position In Range"
+                lbl_Position_Range.Visible = False
                 btnJogLeft_slow.Enabled = True
                 btnJogLeft.Enabled = True
                 btnJogRight.Enabled = True
@@ -212,8 +212,8 @@ Partial Public Class frm_WelletraTool
         ' Uebersetzung and retracted with negative, 148 the reverse. The flag latches, so the
         ' message stays after the fault clears, until the override check further down resets it.
         If (txt_IW_Stoerung_aktuell.Text = "147" And Val(txt_IW_ParA_G_Uebersetzung.Text) > 0) Or (txt_IW_Stoerung_aktuell.Text = "148" And Val(txt_IW_ParA_G_Uebersetzung.Text) < 0) Or Out_Of_Pos_High = 1 Then
-            Label70.Text = "Position Out Of Range (Extended)"
-            Label70.Visible = True
+            lbl_Position_Range.Text = "Position Out Of Range (Extended)"
+            lbl_Position_Range.Visible = True
             CB_Bigger_Range.Visible = True
             Out_Of_Pos_High = 1
 
@@ -236,8 +236,8 @@ Partial Public Class frm_WelletraTool
 
 
         If (txt_IW_Stoerung_aktuell.Text = "148" And Val(txt_IW_ParA_G_Uebersetzung.Text) > 0) Or (txt_IW_Stoerung_aktuell.Text = "147" And Val(txt_IW_ParA_G_Uebersetzung.Text) < 0) Or Out_Of_Pos_Low = 1 Then
-            Label70.Text = "Position Out Of Range (Retracted)"
-            Label70.Visible = True
+            lbl_Position_Range.Text = "Position Out Of Range (Retracted)"
+            lbl_Position_Range.Visible = True
             CB_Bigger_Range.Visible = True
             Out_Of_Pos_Low = 1
 
@@ -478,19 +478,19 @@ Partial Public Class frm_WelletraTool
                 If Type_of_FC = 2 Then
                     ReadParameterDW(180, 0, 1, cb_IW_Bus_Adress.SelectedIndex)
                     ReadParameterDW(181, 0, 1, cb_IW_Bus_BaudRate.SelectedIndex)
-                    Label77.Visible = True
+                    lbl_BusAdress.Visible = True
                     cb_IW_Bus_Adress.Visible = True
                     cb_BusAdress.Visible = False
-                    Label78.Visible = True
+                    lbl_Bus_BaudRate.Visible = True
                     cb_IW_Bus_BaudRate.Visible = True
                     cb_Bus_BaudRate.Visible = False
-                    Label78.Visible = True
+                    lbl_Bus_BaudRate.Visible = True
                 End If
                 If Type_of_FC = 5 Then
-                    Label77.Visible = False
+                    lbl_BusAdress.Visible = False
                     cb_IW_Bus_Adress.Visible = False
                     cb_BusAdress.Visible = False
-                    Label78.Visible = False
+                    lbl_Bus_BaudRate.Visible = False
                     cb_IW_Bus_BaudRate.Visible = False
                     cb_Bus_BaudRate.Visible = False
                 End If
@@ -610,10 +610,10 @@ Partial Public Class frm_WelletraTool
 
 
                 If Type_of_FC = 5 And (Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= 5631) Then 'IO-Link
-                    Label77.Visible = False
+                    lbl_BusAdress.Visible = False
                     cb_IW_Bus_Adress.Visible = False
                     cb_BusAdress.Visible = False
-                    Label78.Visible = False
+                    lbl_Bus_BaudRate.Visible = False
                     cb_IW_Bus_BaudRate.Visible = False
                     cb_Bus_BaudRate.Visible = False
                     ReadParameterDW(185, 0, 1, tb_IP_1.Text)

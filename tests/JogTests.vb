@@ -66,7 +66,7 @@ Public Class JogTests
             w.Connect(link)
             w.WaitForFirstPass()
             w.Pump(600)
-            Assert.Equal("Position Out Of Range (Extended)", w.Form.Label70.Text)
+            Assert.Equal("Position Out Of Range (Extended)", w.Form.lbl_Position_Range.Text)
             Assert.False(w.Form.btnJogLeft_slow.Enabled)
             w.Form.CB_Bigger_Range.Checked = True
             Assert.Equal(311.0, w.Read(615, 0, 1000))
