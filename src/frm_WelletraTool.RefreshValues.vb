@@ -59,7 +59,7 @@ Partial Public Class frm_WelletraTool
                 ' rated frequency of 0 yields Infinity rather than an error, while an empty box
                 ' raises one.
                 locfaktor = CDbl(txt_IW_PME_max_Frequenz.Text) / CDbl(txt_IW_ParA_M_Nennfrequenz.Text)
-                If CDbl(Val(txt_IW_PME_Poti_Einstellung.Text)) < 99 Then
+                If Val(txt_IW_PME_Poti_Einstellung.Text) < 99 Then
                     txt_IW_PME_Poti_Einstellung.BackColor = Color.Orange
                 Else
                     txt_IW_PME_Poti_Einstellung.BackColor = Color.White
@@ -642,40 +642,40 @@ Partial Public Class frm_WelletraTool
             ' Val returns a Double that And converts to a whole number, so a word read back as
             ' negative keeps its two's complement bits: -1 sets all sixteen boxes. Example: 1151
             ' sets B0 to B6 and B10.
-            If (Val(tb_bus_Control_Word.Text) And CInt(1)) <> 0 Then tb_Bus_CW_B0.Text = 1 Else tb_Bus_CW_B0.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(2)) <> 0 Then tb_Bus_CW_B1.Text = 1 Else tb_Bus_CW_B1.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(4)) <> 0 Then tb_Bus_CW_B2.Text = 1 Else tb_Bus_CW_B2.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(8)) <> 0 Then tb_Bus_CW_B3.Text = 1 Else tb_Bus_CW_B3.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(16)) <> 0 Then tb_Bus_CW_B4.Text = 1 Else tb_Bus_CW_B4.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(32)) <> 0 Then tb_Bus_CW_B5.Text = 1 Else tb_Bus_CW_B5.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(64)) <> 0 Then tb_Bus_CW_B6.Text = 1 Else tb_Bus_CW_B6.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(128)) <> 0 Then tb_Bus_CW_B7.Text = 1 Else tb_Bus_CW_B7.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(256)) <> 0 Then tb_Bus_CW_B8.Text = 1 Else tb_Bus_CW_B8.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(512)) <> 0 Then tb_Bus_CW_B9.Text = 1 Else tb_Bus_CW_B9.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(1024)) <> 0 Then tb_Bus_CW_B10.Text = 1 Else tb_Bus_CW_B10.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(2048)) <> 0 Then tb_Bus_CW_B11.Text = 1 Else tb_Bus_CW_B11.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(4096)) <> 0 Then tb_Bus_CW_B12.Text = 1 Else tb_Bus_CW_B12.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(8192)) <> 0 Then tb_Bus_CW_B13.Text = 1 Else tb_Bus_CW_B13.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(16384)) <> 0 Then tb_Bus_CW_B14.Text = 1 Else tb_Bus_CW_B14.Text = 0
-            If (Val(tb_bus_Control_Word.Text) And CInt(32768)) <> 0 Then tb_Bus_CW_B15.Text = 1 Else tb_Bus_CW_B15.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 1) <> 0 Then tb_Bus_CW_B0.Text = 1 Else tb_Bus_CW_B0.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 2) <> 0 Then tb_Bus_CW_B1.Text = 1 Else tb_Bus_CW_B1.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 4) <> 0 Then tb_Bus_CW_B2.Text = 1 Else tb_Bus_CW_B2.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 8) <> 0 Then tb_Bus_CW_B3.Text = 1 Else tb_Bus_CW_B3.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 16) <> 0 Then tb_Bus_CW_B4.Text = 1 Else tb_Bus_CW_B4.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 32) <> 0 Then tb_Bus_CW_B5.Text = 1 Else tb_Bus_CW_B5.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 64) <> 0 Then tb_Bus_CW_B6.Text = 1 Else tb_Bus_CW_B6.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 128) <> 0 Then tb_Bus_CW_B7.Text = 1 Else tb_Bus_CW_B7.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 256) <> 0 Then tb_Bus_CW_B8.Text = 1 Else tb_Bus_CW_B8.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 512) <> 0 Then tb_Bus_CW_B9.Text = 1 Else tb_Bus_CW_B9.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 1024) <> 0 Then tb_Bus_CW_B10.Text = 1 Else tb_Bus_CW_B10.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 2048) <> 0 Then tb_Bus_CW_B11.Text = 1 Else tb_Bus_CW_B11.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 4096) <> 0 Then tb_Bus_CW_B12.Text = 1 Else tb_Bus_CW_B12.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 8192) <> 0 Then tb_Bus_CW_B13.Text = 1 Else tb_Bus_CW_B13.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 16384) <> 0 Then tb_Bus_CW_B14.Text = 1 Else tb_Bus_CW_B14.Text = 0
+            If (Val(tb_bus_Control_Word.Text) And 32768) <> 0 Then tb_Bus_CW_B15.Text = 1 Else tb_Bus_CW_B15.Text = 0
 
             ' Same split for the status word.
-            If (Val(tb_bus_Status_Word.Text) And CInt(1)) <> 0 Then tb_Bus_SW_B0.Text = 1 Else tb_Bus_SW_B0.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(2)) <> 0 Then tb_Bus_SW_B1.Text = 1 Else tb_Bus_SW_B1.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(4)) <> 0 Then tb_Bus_SW_B2.Text = 1 Else tb_Bus_SW_B2.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(8)) <> 0 Then tb_Bus_SW_B3.Text = 1 Else tb_Bus_SW_B3.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(16)) <> 0 Then tb_Bus_SW_B4.Text = 1 Else tb_Bus_SW_B4.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(32)) <> 0 Then tb_Bus_SW_B5.Text = 1 Else tb_Bus_SW_B5.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(64)) <> 0 Then tb_Bus_SW_B6.Text = 1 Else tb_Bus_SW_B6.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(128)) <> 0 Then tb_Bus_SW_B7.Text = 1 Else tb_Bus_SW_B7.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(256)) <> 0 Then tb_Bus_SW_B8.Text = 1 Else tb_Bus_SW_B8.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(512)) <> 0 Then tb_Bus_SW_B9.Text = 1 Else tb_Bus_SW_B9.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(1024)) <> 0 Then tb_Bus_SW_B10.Text = 1 Else tb_Bus_SW_B10.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(2048)) <> 0 Then tb_Bus_SW_B11.Text = 1 Else tb_Bus_SW_B11.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(4096)) <> 0 Then tb_Bus_SW_B12.Text = 1 Else tb_Bus_SW_B12.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(8192)) <> 0 Then tb_Bus_SW_B13.Text = 1 Else tb_Bus_SW_B13.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(16384)) <> 0 Then tb_Bus_SW_B14.Text = 1 Else tb_Bus_SW_B14.Text = 0
-            If (Val(tb_bus_Status_Word.Text) And CInt(32768)) <> 0 Then tb_Bus_SW_B15.Text = 1 Else tb_Bus_SW_B15.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 1) <> 0 Then tb_Bus_SW_B0.Text = 1 Else tb_Bus_SW_B0.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 2) <> 0 Then tb_Bus_SW_B1.Text = 1 Else tb_Bus_SW_B1.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 4) <> 0 Then tb_Bus_SW_B2.Text = 1 Else tb_Bus_SW_B2.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 8) <> 0 Then tb_Bus_SW_B3.Text = 1 Else tb_Bus_SW_B3.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 16) <> 0 Then tb_Bus_SW_B4.Text = 1 Else tb_Bus_SW_B4.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 32) <> 0 Then tb_Bus_SW_B5.Text = 1 Else tb_Bus_SW_B5.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 64) <> 0 Then tb_Bus_SW_B6.Text = 1 Else tb_Bus_SW_B6.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 128) <> 0 Then tb_Bus_SW_B7.Text = 1 Else tb_Bus_SW_B7.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 256) <> 0 Then tb_Bus_SW_B8.Text = 1 Else tb_Bus_SW_B8.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 512) <> 0 Then tb_Bus_SW_B9.Text = 1 Else tb_Bus_SW_B9.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 1024) <> 0 Then tb_Bus_SW_B10.Text = 1 Else tb_Bus_SW_B10.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 2048) <> 0 Then tb_Bus_SW_B11.Text = 1 Else tb_Bus_SW_B11.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 4096) <> 0 Then tb_Bus_SW_B12.Text = 1 Else tb_Bus_SW_B12.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 8192) <> 0 Then tb_Bus_SW_B13.Text = 1 Else tb_Bus_SW_B13.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 16384) <> 0 Then tb_Bus_SW_B14.Text = 1 Else tb_Bus_SW_B14.Text = 0
+            If (Val(tb_bus_Status_Word.Text) And 32768) <> 0 Then tb_Bus_SW_B15.Text = 1 Else tb_Bus_SW_B15.Text = 0
 
             ReadParameterDW(Convert.ToInt32(nud_PME_Parameter_Adresse_BP.Value), Convert.ToInt32(nud_PME_Parameter_Subadresse_BP.Value), Convert.ToInt32(nud_PME_Parameter_Faktor_BP.Value), txt_IW_Parameter_Wert_BP.Text)
             tab_BusSettings_was_read = True
@@ -754,22 +754,22 @@ Partial Public Class frm_WelletraTool
         ReadParameterDW(509, 0, 1, cb_IW_Source_Controlword.SelectedIndex)
         ' Bit 0 is DIN1 up to bit 7 as DIN8; e.g. 5 sets DIN1 and DIN3. The outputs below use the
         ' same layout.
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(128)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN8.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN8.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(64)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN7.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN7.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(32)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN6.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN6.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(16)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN5.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN5.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(8)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN4.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN4.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(4)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN3.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN3.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(2)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN2.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN2.Text = 0
-        If (Val(txt_IW_Digitale_Eingaenge.Text) And CInt(1)) <> 0 Then txt_IW_Digitale_Eingaenge_DIN1.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN1.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(128)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT8.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT8.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(64)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT7.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT7.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(32)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT6.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT6.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(16)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT5.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT5.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(8)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT4.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT4.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(4)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT3.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT3.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(2)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT2.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT2.Text = 0
-        If (Val(txt_IW_Digitale_Ausgaenge.Text) And CInt(1)) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT1.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT1.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 128) <> 0 Then txt_IW_Digitale_Eingaenge_DIN8.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN8.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 64) <> 0 Then txt_IW_Digitale_Eingaenge_DIN7.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN7.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 32) <> 0 Then txt_IW_Digitale_Eingaenge_DIN6.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN6.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 16) <> 0 Then txt_IW_Digitale_Eingaenge_DIN5.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN5.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 8) <> 0 Then txt_IW_Digitale_Eingaenge_DIN4.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN4.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 4) <> 0 Then txt_IW_Digitale_Eingaenge_DIN3.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN3.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 2) <> 0 Then txt_IW_Digitale_Eingaenge_DIN2.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN2.Text = 0
+        If (Val(txt_IW_Digitale_Eingaenge.Text) And 1) <> 0 Then txt_IW_Digitale_Eingaenge_DIN1.Text = 1 Else txt_IW_Digitale_Eingaenge_DIN1.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 128) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT8.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT8.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 64) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT7.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT7.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 32) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT6.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT6.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 16) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT5.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT5.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 8) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT4.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT4.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 4) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT3.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT3.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 2) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT2.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT2.Text = 0
+        If (Val(txt_IW_Digitale_Ausgaenge.Text) And 1) <> 0 Then txt_IW_Digitale_Ausgaenge_DOUT1.Text = 1 Else txt_IW_Digitale_Ausgaenge_DOUT1.Text = 0
         ' The end flags clear in two cases: the override is checked and the position is back
         ' strictly between the saved limits, or the override is unchecked and none of the 147/148
         ' forms tested here is reported. Clearing also unchecks and hides the override. The later
@@ -788,12 +788,12 @@ Partial Public Class frm_WelletraTool
             ReadParameterDW(700, 1, 10, txt_IW_Warning.Text)
             ReadParameterDW(700, 2, 10, txt_IW_Reason_not_to_start.Text)
             ReadParameterDW(741, 4, 1, txt_IW_Bus_Out_5.Text)
-            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And CInt(16)) <> 0 Then
+            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And 16) <> 0 Then
                 PB_FU_laeuft.Visible = True
             Else
                 PB_FU_laeuft.Visible = False
             End If
-            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And CInt(1)) <> 0 And (Val(txt_IW_Bus_Out_5.Text) And CInt(16)) = 0 Then 'READY
+            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And 1) <> 0 And (Val(txt_IW_Bus_Out_5.Text) And 16) = 0 Then 'READY
                 PB_Einschaltbereit.Visible = True
             Else
                 PB_Einschaltbereit.Visible = False
@@ -810,12 +810,12 @@ Partial Public Class frm_WelletraTool
             ReadParameterDW(700, 1, 10, txt_IW_Warning.Text)
             ReadParameterDW(700, 2, 10, txt_IW_Reason_not_to_start.Text)
             ReadParameterDW(741, 4, 1, txt_IW_Bus_Out_5.Text)
-            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And CInt(16)) <> 0 Then
+            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And 16) <> 0 Then
                 PB_FU_laeuft.Visible = True
             Else
                 PB_FU_laeuft.Visible = False
             End If
-            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And CInt(1)) <> 0 And (Val(txt_IW_Bus_Out_5.Text) And CInt(16)) = 0 Then 'READY
+            If sp_ComConnection.IsOpen = True And (Val(txt_IW_Bus_Out_5.Text) And 1) <> 0 And (Val(txt_IW_Bus_Out_5.Text) And 16) = 0 Then 'READY
                 PB_Einschaltbereit.Visible = True
             Else
                 PB_Einschaltbereit.Visible = False
