@@ -15,6 +15,7 @@ Partial Public Class frm_WelletraTool
         If password_level >= 8 Then
             If Not tab_Main.TabPages.Contains(WELLETRA_Actuator_Settings_Tab) Then tab_Main.TabPages.Add(WELLETRA_Actuator_Settings_Tab)
         Else
+            If tab_Main.SelectedTab Is WELLETRA_Actuator_Settings_Tab Then tab_Main.SelectedIndex = 0 'set to fixed tab
             tab_Main.TabPages.Remove(WELLETRA_Actuator_Settings_Tab)
         End If
     End Sub

@@ -39,14 +39,17 @@ Public Class PageTests
             w.SetLevel(8)
             Assert.Same(w.Form.pg_CylinderSettings, w.Form.tab_Main.TabPages(5))
             w.Form.tab_Main.SelectedIndex = 5
-            Assert.Equal(5, w.Form.tab_Main.SelectedIndex)
-            w.Form.tab_Main.SelectedIndex = 0
+            w.Form.nud_ParA_Bremsenwiderstand_Wert.Select()
+            Assert.True(w.Form.pg_CylinderSettings.ContainsFocus)
             w.Field("password_reset_counter") = 601
             w.Call("tim_RefreshValues_Tick", Nothing, EventArgs.Empty)
+            w.Pump(300)
             Assert.Equal(0, w.Field("password_level"))
             Assert.Equal("", w.Form.tb_password.Text)
             Assert.Equal(5, w.Form.tab_Main.TabCount)
             Assert.DoesNotContain(w.Form.pg_CylinderSettings, w.Form.tab_Main.TabPages.Cast(Of TabPage)())
+            Assert.Same(w.Form.pg_Connection, w.Form.tab_Main.SelectedTab)
+            Assert.True(w.Form.Visible)
             Assert.Empty(w.Messages)
         End Using
     End Sub
