@@ -11,11 +11,14 @@ Module ErrorHandler
         ' Nothing is logged until the user closes the modal message box.
         Dim objFSO As New Scripting.FileSystemObject
         Dim objTextStream As Scripting.TextStream
+        ' Taken before the box: a timer tick while it is open can clear Err.
+        Dim intErrNumber As Integer = Err.Number
+        Dim strErrDescription As String = Err.Description
 
         ' Meldung anzeigen
         MsgBox("Es ist ein Fehler aufgetreten, bitte starten Sie die Anwendung erneut!" &
                vbCrLf & vbCrLf &
-               "( " & Err.Number & " )" & vbTab & Err.Description &
+               "( " & intErrNumber & " )" & vbTab & strErrDescription &
                vbCrLf & vbCrLf &
                "Modul: " & ErrorObject &
                vbCrLf &
@@ -37,8 +40,8 @@ Module ErrorHandler
         End If
 
         ' Fehlermeldung ins Logfile schreiben
-        objTextStream.WriteLine(Format(Now, "yyyy-MM-dd, HH:mm:ss") & vbTab & Err.Number & vbTab & _
-                                Err.Description & vbTab & ErrorObject & vbTab & _
+        objTextStream.WriteLine(Format(Now, "yyyy-MM-dd, HH:mm:ss") & vbTab & intErrNumber & vbTab & _
+                                strErrDescription & vbTab & ErrorObject & vbTab & _
                                 ErrorRoutine & vbTab & ErrorComment)
         ' If opening or writing throws, this Close is skipped and the exception leaves the error
         ' handler itself.
